@@ -22,7 +22,7 @@ Friend Class TestApplication
 End Class
 
 Friend Module TestEnvironment
-    Public Const TestDatabase As String = "worktime3_test"
+    Public ReadOnly TestDatabase As String = If(Environment.GetEnvironmentVariable("WT3_TEST_DB"), "worktime3_test")
 
     ''' <summary>Empties the data set, deletes the data file and resets the settings.</summary>
     Public Sub ResetProgram(Optional dbPassword As String = "")
