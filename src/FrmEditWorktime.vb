@@ -1029,7 +1029,8 @@ Public Class FrmEditWorktime
                 ChbPublicHoliday.Enabled = True
                 ' Only the weekend boxes are unchecked here. A type chosen for the previous date,
                 ' such as own holiday or public holiday, stays selected together with its
-                ' MyDayTypId.
+                ' MyDayTypId; an unchecked weekend type leaves no type chosen.
+                If ChbSaturday.Checked OrElse ChbSunday.Checked Then MyDayTypId = -1
                 ChbSaturday.Checked = False
                 ChbSaturday.Enabled = False
                 ChbSunday.Checked = False
@@ -1087,7 +1088,7 @@ Public Class FrmEditWorktime
     Private Sub WtbSaveClose_Click(sender As Object, e As EventArgs) Handles WtbSaveClose.Click
 
         ' Zeiten überprüfen
-        If Not CType(TimeDiff(CType(ClFrom.Text, Date), CType(ClEnd.Text, Date), NudBreakTime.Value), Single) Mod 0.25 = 0 Then
+        If Not CType(TimeDiff(CType(ClFrom.Text, Date), CType(If(ClEnd.Text = "24:00", "00:00", ClEnd.Text), Date), NudBreakTime.Value), Single) Mod 0.25 = 0 Then
 
             ClFrom.Focus()
             MessageBox.Show(My.Resources.Language.Msg_SpecifiedTime, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -1120,7 +1121,7 @@ Public Class FrmEditWorktime
     Private Sub WtbSaveNew_Click(sender As Object, e As EventArgs) Handles WtbSaveNew.Click
 
         ' Zeiten überprüfen
-        If Not CType(TimeDiff(CType(ClFrom.Text, Date), CType(ClEnd.Text, Date), NudBreakTime.Value), Single) Mod 0.25 = 0 Then
+        If Not CType(TimeDiff(CType(ClFrom.Text, Date), CType(If(ClEnd.Text = "24:00", "00:00", ClEnd.Text), Date), NudBreakTime.Value), Single) Mod 0.25 = 0 Then
 
             ClFrom.Focus()
             MessageBox.Show(My.Resources.Language.Msg_SpecifiedTime, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -38,6 +38,8 @@ Public Class FrmSerialInput
 
         McSerieDate.MinDate = DateAdd(DateInterval.Day, 1, GetLastWorktimeDate())
         McSerieDate.MaxDate = DateAdd(DateInterval.Month, 3, GetLastWorktimeDate())
+        ' A selection equal to the calendar's current one raises no DateChanged, so fill the labels here.
+        McSerieDate_DateChanged(McSerieDate, New DateRangeEventArgs(McSerieDate.SelectionStart, McSerieDate.SelectionEnd))
     End Sub
 
     Private Sub FrmSerialInput_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
