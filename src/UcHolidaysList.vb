@@ -200,6 +200,7 @@ Public Class UcHolidaysList
             .StandardTab = False                                                     'Mit Tab nicht zum Kopf der Tabelle.
             'Verknüpfung mit der Tabelle.
             .DataSource = DtHolidaysList
+            .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 
         MyBase.OnLoad(e)

@@ -213,6 +213,7 @@ Public Class UcOvertimeAccount
       .CellBorderStyle = DataGridViewCellBorderStyle.Single
       .StandardTab = False
       .DataSource = DvOvertime
+      .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
     End With
 
     ' Date of beginning of calculation of overtimes 

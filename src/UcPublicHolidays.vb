@@ -220,6 +220,7 @@ Public Class UcPublicHolidays
             ' AutoGenerateColumns must already be False here, or bound columns would be generated
             ' alongside the manual ones.
             .DataSource = MyPublicHolidays
+            .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 
         ' OwnHolidays
@@ -277,6 +278,7 @@ Public Class UcPublicHolidays
             ' StandardTab False lets Tab move between cells while editing. The read-only public
             ' grid uses True, so Tab leaves that grid instead.
             .DataSource = MyOwnHolidays
+            .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 
         ' Called last so Load handlers see the captions and grids already set up.

@@ -274,6 +274,7 @@ Public Class UcWorktime
             ' Assigning DataSource raises DataSourceChanged, which builds the grid columns.
             ' AutoGenerateColumns is off, so the grid has no columns before this line.
             .DataSource = BsWorktime
+            .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 
         'Init filter
