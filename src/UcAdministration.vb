@@ -371,6 +371,9 @@ Public Class UcAdministration
             .Columns(9).Width = 75
             .Columns(9).MinimumWidth = 75
             .Columns(9).DataPropertyName = "Ud_AppSize"
+            ' Mono binds a column to its DataPropertyName only as the column is added; a new binding
+            ' context binds the columns again, now with their names.
+            .BindingContext = New BindingContext()
         End With
     End Sub
 
@@ -528,6 +531,9 @@ Public Class UcAdministration
             .Columns(4).MinimumWidth = 75
             .Columns(4).DataPropertyName = "Ex_Hrs24"
 
+            ' Mono binds a column to its DataPropertyName only as the column is added; a new binding
+            ' context binds the columns again, now with their names.
+            .BindingContext = New BindingContext()
         End With
     End Sub
 
@@ -582,10 +588,13 @@ Public Class UcAdministration
             .Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
             .Columns(2).ReadOnly = False
             .Columns(2).MinimumWidth = 150
-            .Columns(2).Width = 15
+            .Columns(2).Width = 150
             .Columns(2).DataPropertyName = "Ph_Name"
             CType(.Columns(2), DataGridViewTextBoxColumn).MaxInputLength = 50
 
+            ' Mono binds a column to its DataPropertyName only as the column is added; a new binding
+            ' context binds the columns again, now with their names.
+            .BindingContext = New BindingContext()
         End With
 
     End Sub
