@@ -199,7 +199,7 @@ Public Class UcHolidaysList
             .CellBorderStyle = DataGridViewCellBorderStyle.Single                    'Rahmen zwischen den Zellen.
             .StandardTab = False                                                     'Mit Tab nicht zum Kopf der Tabelle.
             'Verknüpfung mit der Tabelle.
-            .DataSource = DtHolidaysList
+            .DataSource = New BindingSource(DtHolidaysList, "") ' its own CurrencyManager, so the rebind below does not leave Mono a second one adding rows
             .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 

@@ -212,7 +212,7 @@ Public Class UcOvertimeAccount
       .ColumnHeadersVisible = True
       .CellBorderStyle = DataGridViewCellBorderStyle.Single
       .StandardTab = False
-      .DataSource = DvOvertime
+      .DataSource = New BindingSource(DvOvertime, "") ' its own CurrencyManager, so the rebind below does not leave Mono a second one adding rows
       .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
     End With
 

@@ -219,7 +219,7 @@ Public Class UcPublicHolidays
             ' Assigning DataSource fires DataSourceChanged, which builds the columns.
             ' AutoGenerateColumns must already be False here, or bound columns would be generated
             ' alongside the manual ones.
-            .DataSource = MyPublicHolidays
+            .DataSource = New BindingSource(MyPublicHolidays, "") ' its own CurrencyManager, so the rebind below does not leave Mono a second one adding rows
             .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 
@@ -277,7 +277,7 @@ Public Class UcPublicHolidays
             .StandardTab = False
             ' StandardTab False lets Tab move between cells while editing. The read-only public
             ' grid uses True, so Tab leaves that grid instead.
-            .DataSource = MyOwnHolidays
+            .DataSource = New BindingSource(MyOwnHolidays, "") ' its own CurrencyManager, so the rebind below does not leave Mono a second one adding rows
             .BindingContext = New BindingContext ' Mono links columns added in DataSourceChanged only on a new binding
         End With
 

@@ -158,7 +158,8 @@ Public Class WorktimeTests
     Public Sub Job10_EditADay()
         Using Main As FrmMain = StartWithMay()
             Open(Main, NavigationEventArgs.EventResult.Worktime)
-            Field(Of DataGridView)(Main.MyWorktime, "DgvWorktime").Rows(11).Selected = True
+            Dim Grid As DataGridView = Field(Of DataGridView)(Main.MyWorktime, "DgvWorktime")
+            Grid.CurrentCell = Grid.Rows(11).Cells(2)
             WhenShown("FrmEditWorktime",
                 Sub(F)
                     Dim EndBox As ClTimebox = Field(Of ClTimebox)(F, "ClEnd")
@@ -180,7 +181,7 @@ Public Class WorktimeTests
         Using Main As FrmMain = StartWithMay()
             Open(Main, NavigationEventArgs.EventResult.Worktime)
             Dim Grid As DataGridView = Field(Of DataGridView)(Main.MyWorktime, "DgvWorktime")
-            Grid.Rows(19).Selected = True
+            Grid.CurrentCell = Grid.Rows(19).Cells(2)
             Answer(DialogResult.OK)
             Field(Of Button)(Main.MyWorktime, "WtbDelete").PerformClick()
             Pump()
