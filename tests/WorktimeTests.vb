@@ -16,16 +16,25 @@ Public Class WorktimeTests
     End Sub
 
     ''' <summary>Writes the data file with the user row and the given days, then starts the program on it.</summary>
-    Private Shared Function StartWith(Seed As Action) As FrmMain
+    ''' <summary>
+    ''' Resets the program and takes on its culture (en-GB, App_Language 1) before any row is added:
+    ''' FrmMain sets it only when made, each test starts in the runner's culture, and a date filter
+    ''' that the code builds as text (GetRemainingHolidays) and leaves on the table must parse later.
+    ''' </summary>
+    Private Shared Sub Reset()
         ResetProgram()
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture("en-GB")
+        AppDataSet.Locale = Threading.Thread.CurrentThread.CurrentCulture
+    End Sub
+
+    Private Shared Function StartWith(Seed As Action) As FrmMain
+        Reset()
         T("User").Rows.Add(1, "Org", "P-5", "Helper Five", "1", "h5@mail.example", "X 5", "0730", "1615", "0730", "1445", 0.75D, 30D, 30D, 1)
         Seed()
         SaveAppDataset()
         AppDataSet.Clear()
         AppDataSet.AcceptChanges()
         Dim Main As FrmMain = New TestApplication().CreateMainForm()
-        ' The program's data set is made after FrmMain has set the culture; here it was made before.
-        AppDataSet.Locale = Threading.Thread.CurrentThread.CurrentCulture
         Main.Show()
         Pump(200)
         Return Main
@@ -403,8 +412,7 @@ Public Class WorktimeTests
 
     <Fact>
     Public Sub GetRemainingHolidaysAddsLeavePerYearAndSubtractsHolidays()
-        ResetProgram()
-        AppDataSet.Locale = Threading.Thread.CurrentThread.CurrentCulture
+        Reset()
         T("User").Rows.Add(1, "", "", "", "", "", "", "0730", "1615", "0730", "1445", 0.75D, 30D, 5D, 0)
         AddDay(#12/1/2023#, 6)
         AddDay(#3/3/2025#, 5)
