@@ -20,7 +20,7 @@ Namespace AutoUpdaterDotNET
         ' Reads <item><version> from the XML at AppCast. Synchronous False: the check runs on a
         ' worker thread and the message is shown on the caller's thread.
         Public Shared Sub Start(AppCast As String, Credentials As NetworkCredential, Optional MyAssembly As Assembly = Nothing)
-            Dim Installed As Version = If(MyAssembly, Assembly.GetEntryAssembly()).GetName().Version
+            Dim Installed As Version = If(MyAssembly, If(Assembly.GetEntryAssembly(), Assembly.GetCallingAssembly())).GetName().Version
             Dim Context As SynchronizationContext = SynchronizationContext.Current
             If Synchronous OrElse Context Is Nothing Then
                 Check(AppCast, Credentials, Installed, Nothing)
