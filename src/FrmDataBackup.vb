@@ -112,7 +112,10 @@ Public Class FrmDataBackup
             ' still held in memory.
             ModApplication.DatasetDoNotSave = True
             Thread.Sleep(5000)
-            Application.Exit()
+            ' The main form closes once this dialog has ended (a form under a modal dialog ignores
+            ' Close on Mono), so its Closed handler saves the settings and exits.
+            Close()
+            FrmMain.BeginInvoke(New MethodInvoker(AddressOf FrmMain.Close))
         End If
     End Sub
 End Class
