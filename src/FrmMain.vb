@@ -231,6 +231,11 @@ Public Class FrmMain
 			My.Settings.FrmMain_Location = Location
 			My.Settings.FrmMain_Size = Size
 		End If
+		' Mono saves a setting it has not read from the settings file as an empty value; set each
+		' one to its own value so that defaults are saved as such.
+		For Each Value As System.Configuration.SettingsPropertyValue In My.Settings.PropertyValues
+			Value.PropertyValue = Value.PropertyValue
+		Next
 		My.Settings.Save()
 
 		MyInfoCenter?.Dispose()

@@ -74,7 +74,11 @@ Public Class FrameTests
 
     <Fact>
     Public Sub Job03_ExitSavesDataFileWindowPlaceAndSettingsForTheNextStart()
-        Dim Main As FrmMain = StartProgram()
+        ResetProgram()
+        Worktime_3.My.Settings.CallSettingUpgrade = True
+        Dim Main As FrmMain = New TestApplication().CreateMainForm()
+        Main.Show()
+        Worktime_3.My.Settings.App_Start = 1
         Main.Location = New Point(120, 90)
         Main.Size = New Size(1000, 760)
         UserRow(AppDataSet)("User_Name") = "Closing User"
@@ -82,8 +86,8 @@ Public Class FrameTests
         Pump()
         Assert.True(Main.IsDisposed)
 
-        Assert.Equal({"120, 90", "1000, 760", "Normal", TestDatabase},
-                     {"FrmMain_Location", "FrmMain_Size", "FrmMain_WindowState", "DB_DatabaseName"}.Select(AddressOf SavedSetting))
+        Assert.Equal({"120, 90", "1000, 760", "Normal", "1"},
+                     {"FrmMain_Location", "FrmMain_Size", "FrmMain_WindowState", "App_Start"}.Select(AddressOf SavedSetting))
         ' Settings still on their defaults must come back as such, not as empty values.
         Assert.Equal("SkyBlue", If(SavedSetting("DayTypColor00"), "SkyBlue"))
         Assert.Equal("03/19/1960 00:30:00", If(SavedSetting("DB_LastUpdate"), "03/19/1960 00:30:00"))
