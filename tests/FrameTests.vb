@@ -235,7 +235,9 @@ Public Class FrameTests
                                    End Sub)
         Press(Main, Keys.F4)
         Pump(200)
+        ' The main form closed through its own Closed handler, which saved the settings.
         Assert.True(Main.IsDisposed)
+        Assert.Equal(Folder & "\", SavedSetting("StoragePath"))
         Assert.Equal(File.ReadAllText(Backup), File.ReadAllText(GetAppDatasetFile()))
         Directory.Delete(Folder, True)
     End Sub
