@@ -282,8 +282,8 @@ Partial Public Class FrmEditExpenses : Inherits Form
 
         '2. Seite "Verpflegung"
         CmbCountry.DropDownHeight = 200
-        ' Binding makes BsExpensesRates raise CurrentChanged. That fills the rate labels and,
-        ' through LabBigFlatRateValue1, the deduction amounts.
+        ' BsExpensesRates_CurrentChanged fills the rate labels and, through LabBigFlatRateValue1,
+        ' the deduction amounts; it is called once below, as Mono raises no CurrentChanged here.
         CmbCountry.DataSource = BsExpensesRates
         CmbCountry.DisplayMember = "Ex_Country"
         CmbCountry.ValueMember = "Ex_Id"
@@ -319,7 +319,7 @@ Partial Public Class FrmEditExpenses : Inherits Form
             ClFrom.TextTime = DataRow.Item("Ep_Begin").ToString
             ClEnd.TextTime = DataRow.Item("Ep_End").ToString
             TxtPurpose.Text = DataRow.Item("Ep_Purpose").ToString
-            CmbCountry.SelectedValue = CType(DataRow.Item("Ep_RatesId"), Integer)
+            CmbCountry.SelectedValue = CType(DataRow.Item("Ep_RatesId"), Short)
             If CType(DataRow.Item("Ep_Reduction1"), Single).Equals(0.0F) = False Then
                 ChbBreakfast.Checked = True
             End If
@@ -327,6 +327,7 @@ Partial Public Class FrmEditExpenses : Inherits Form
                 ChbReduction.Checked = True
             End If
         End If
+        BsExpensesRates_CurrentChanged(BsExpensesRates, EventArgs.Empty)
 
         'Formularname festlegen
         Text = MyText
@@ -716,7 +717,7 @@ Partial Public Class FrmEditExpenses : Inherits Form
         If MyId.Equals(0) Then MyId = GetNextDocumentId() 'Lade die nächste ID für die Spese
         ' CellValidating rejects the empty title, so the user must enter one before leaving the
         ' cell.
-        DgvDocuments.Rows.Add(MyId, "", MyDocumentKinds(0), MyDocumentPayments(0), 0)
+        DgvDocuments.Rows.Add(MyId, "", MyDocumentKinds(0), MyDocumentPayments(0), 0D)
         DgvDocuments.Rows(DgvDocuments.Rows.Count - 1).Selected = True
         DgvDocuments.CurrentCell = DgvDocuments.Rows(DgvDocuments.Rows.Count - 1).Cells(1) 'Zeige den ersten leeren Verwendungzweck zum ändern an 
         DgvDocuments.BeginEdit(True)                                             'Bearbeitungsmodus aktivieren

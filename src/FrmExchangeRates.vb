@@ -62,7 +62,7 @@ Public Class FrmExchangeRates
             ' first entry is selected instead.
             If Not CurrentCountryId.Equals(0) Then
                 If Not AppDataSet.ExpenseRates.FindByEx_Id(CurrentCountryId)("Ex_Currency").ToString = "EUR" Then
-                    .SelectedValue = CurrentCountryId
+                    .SelectedValue = CShort(CurrentCountryId)
                 Else
                     .SelectedIndex = 0
                 End If
