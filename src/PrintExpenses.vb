@@ -201,11 +201,14 @@ Public Class PrintExpenses
         Dim MarginTop As Single = e.PageSettings.HardMarginY
 
         'Weitere Variablen, die zum positionieren von Elementen auf der Papierseite gebraucht werden
-        Dim PrintHeight As Single = (e.PageSettings.PrintableArea.Height - (MarginLeft * 2))
+        ' Mono reports an empty PrintableArea and no hard margins; the paper size, likewise in
+        ' portrait orientation, stands in for it there.
+        Dim Printable As RectangleF = If(e.PageSettings.PrintableArea.IsEmpty, New RectangleF(0, 0, e.PageSettings.PaperSize.Width, e.PageSettings.PaperSize.Height), e.PageSettings.PrintableArea)
+        Dim PrintHeight As Single = (Printable.Height - (MarginLeft * 2))
         ' PrintHeight serves as the horizontal extent of the frame and PrintWidth as the vertical
         ' one; every rectangle and line below uses them that way. Example: a printable Height of
         ' 1150 with HardMarginX 20 gives a frame 1110 wide.
-        Dim PrintWidth As Single = (e.PageSettings.PrintableArea.Width - (MarginTop * 2))
+        Dim PrintWidth As Single = (Printable.Width - (MarginTop * 2))
 
         'Hilfsvariablen, die die Druckbaren Bereiche verwalten werden
         Dim YPosition As Single
