@@ -131,32 +131,30 @@ Public Class UcExpenseRates
         With DgvExpenseRates
 
             ' Columns are addressed by index 0 to 8 in every handler below, so their order must
-            ' not change.
-            .Columns.Add("ColCR_Id", My.Resources.Language.List_No)
+            ' not change. DataPropertyName is given before a column is added: Mono binds a column
+            ' to its field only when it is added to a bound grid.
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Id", .HeaderText = My.Resources.Language.List_No, .DataPropertyName = "Ex_Id"})
             .Columns(0).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
             .Columns(0).SortMode = DataGridViewColumnSortMode.Automatic
             .Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             .Columns(0).ReadOnly = True
             .Columns(0).Width = 50
-            .Columns(0).DataPropertyName = "Ex_Id"
 
-            .Columns.Add("ColCR_Country", My.Resources.Language.List_Country)
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Country", .HeaderText = My.Resources.Language.List_Country, .DataPropertyName = "Ex_Country"})
             .Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
             .Columns(1).SortMode = DataGridViewColumnSortMode.Automatic
             .Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
             .Columns(1).ReadOnly = True
             .Columns(1).MinimumWidth = 200
-            .Columns(1).DataPropertyName = "Ex_Country"
 
-            .Columns.Add("ColCR_Currency", My.Resources.Language.List_Currency)
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Currency", .HeaderText = My.Resources.Language.List_Currency, .DataPropertyName = "Ex_Currency"})
             .Columns(2).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
             .Columns(2).SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             .Columns(2).ReadOnly = True
             .Columns(2).Width = 75
-            .Columns(2).DataPropertyName = "Ex_Currency"
 
-            .Columns.Add("ColCR_Hrs08", My.Resources.Language.List_From8Hrs)
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Hrs08", .HeaderText = My.Resources.Language.List_From8Hrs, .DataPropertyName = "Ex_Hrs08"})
             .Columns(3).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
             .Columns(3).SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -164,18 +162,16 @@ Public Class UcExpenseRates
             ' The euro sign is literal text and is shown whatever Ex_Currency says.
             .Columns(3).DefaultCellStyle.Format = "0.00 €"
             .Columns(3).Width = 90
-            .Columns(3).DataPropertyName = "Ex_Hrs08"
 
-            .Columns.Add("ColCR_Hrs24", My.Resources.Language.List_At24Hrs)
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Hrs24", .HeaderText = My.Resources.Language.List_At24Hrs, .DataPropertyName = "Ex_Hrs24"})
             .Columns(4).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
             .Columns(4).SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns(4).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             .Columns(4).ReadOnly = True
             .Columns(4).DefaultCellStyle.Format = "0.00 €"
             .Columns(4).Width = 90
-            .Columns(4).DataPropertyName = "Ex_Hrs24"
 
-            .Columns.Add("ColCR_Extra", My.Resources.Language.List_Extra)
+            .Columns.Add(New DataGridViewTextBoxColumn With {.Name = "ColCR_Extra", .HeaderText = My.Resources.Language.List_Extra, .DataPropertyName = "Ex_Extra"})
             .Columns(5).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
             .Columns(5).SortMode = DataGridViewColumnSortMode.NotSortable
             .Columns(5).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -185,7 +181,6 @@ Public Class UcExpenseRates
             .Columns(5).DefaultCellStyle.Format = "0.0 '%'"
             .Columns(5).DefaultCellStyle.BackColor = My.Settings.TableSpezialBackColor1
             .Columns(5).Width = 70
-            .Columns(5).DataPropertyName = "Ex_Extra"
 
             .Columns.Add("ColCR_Small", My.Resources.Language.List_PSmall)
             .Columns(6).AutoSizeMode = DataGridViewAutoSizeColumnMode.NotSet
