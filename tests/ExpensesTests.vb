@@ -91,8 +91,6 @@ Public Class ExpensesTests
             Assert.Equal("100.00", G.Rows(0).Cells(6).FormattedValue)   ' hotel, private
             Assert.Equal("30.00", G.Rows(0).Cells(9).FormattedValue)    ' vehicle, Visa
             Assert.Equal("114.00", G.Rows(0).Cells(12).FormattedValue)  ' payback
-            Assert.Equal("78.90 €", Text(Main.MyExpenses, "LabValueTotal"))
-            Assert.Equal("-35.40 €", Text(Main.MyExpenses, "LabValueTotReductions"))
             Assert.Equal("143.50 €", Text(Main.MyExpenses, "LabValuePayout"))
 
             Dim Month As ComboBox = Field(Of ComboBox)(Main.MyExpenses, "CmbFilterMonth")
@@ -264,6 +262,70 @@ Public Class ExpensesTests
             ' One point for the only month with costs: flat rates plus deductions, and the total line.
             Assert.Equal(43.5, Assert.Single(Chart.Series(0).Points).YValues(0), 3)
             Assert.Equal(173.5, Assert.Single(Chart.Series(4).Points).YValues(0), 3)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Rules_FlatRateByHoursAwayAndDeductionsFromTheDailyRate()
+        ' USA: 40 from 8 hours, 59 for 24 hours, 10 % extra; breakfast -20 %, reduction -40 % of 59.
+        Using Main As FrmMain = StartWithExpenses()
+            For Each Travel As String() In {({"0", "24", "64.9", "True"}), ({"6", "23", "44", "True"}), ({"8", "16", "44", "False"})}
+                Dim ReductionOpen As Boolean
+                InDialog(Main, "WtbNew", Sub(F)
+                                             Field(Of ClTimebox)(F, "ClFrom").TextTime = Travel(0)
+                                             Field(Of ClTimebox)(F, "ClEnd").TextTime = Travel(1)
+                                             Field(Of TextBox)(F, "TxtPurpose").Text = "Messe Las Vegas"
+                                             Click(F, "WtbNextTap")
+                                             Assert.Equal("-11.80 €", Text(F, "LabBreakfastValue"))
+                                             Field(Of CheckBox)(F, "ChbBreakfast").Checked = True
+                                             ReductionOpen = Field(Of CheckBox)(F, "ChbReduction").Enabled
+                                             Field(Of CheckBox)(F, "ChbReduction").Checked = ReductionOpen
+                                             Click(F, "WtbNextTap")
+                                             Click(F, "WtbSaveClose")
+                                         End Sub)
+                Dim Day As DsWorktime.ExpensesRow = AppDataSet.Expenses.OrderBy(Function(R) R.Ep_Date).Last()
+                Assert.Equal(CSng(Travel(2)), Day.Ep_FlatRate, 3)
+                Assert.Equal(CBool(Travel(3)), ReductionOpen)
+                Assert.Equal(-11.8F, Day.Ep_Reduction1, 3)
+                Assert.Equal(If(ReductionOpen, -23.6F, 0F), Day.Ep_Reduction2, 3)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Rules_ExchangeRateIsEuroPerForeignUnit()
+        Dim Feed As String = Path.GetTempFileName()
+        File.WriteAllText(Feed, "<Envelope><Cube><Cube time='2026-03-02'><Cube currency='CHF' rate='0.95'/></Cube></Cube></Envelope>")
+        Using Main As FrmMain = StartWithExpenses()
+            AppDataSet.ExpenseRates.AddExpenseRatesRow(4, "Vietnam", "VND", 30, 45, 0, False)
+            Worktime_3.My.Settings("OnlineExchangeRates") = Feed
+            ' A euro country shows the first foreign one; a currency missing from the feed converts nothing.
+            For Each Country As String() In {({"1", "CHF", "1 CHF = 1.052632 €", "105.26 €"}), ({"4", "VND", "", "??"})}
+                Using X As New FrmExchangeRates With {.CountryId = CInt(Country(0))}
+                    X.Show()
+                    Do
+                        Pump()
+                    Loop While Field(Of ComponentModel.BackgroundWorker)(X, "BgwExchangeRates").IsBusy
+                    Pump()
+                    Field(Of NumericUpDown)(X, "NudAmount").Value = 100
+                    Assert.Equal(Country(1), Text(X, "LabCurrencyValue"))
+                    Assert.Equal(Country(2), Text(X, "LabRateValue"))
+                    Assert.Equal(Country(3), Text(X, "LabAmountValue"))
+                End Using
+            Next
+        End Using
+        File.Delete(Feed)
+    End Sub
+
+    <Fact>
+    Public Sub Rules_MonthTotalsAsTheReportFooter()
+        Using Main As FrmMain = StartWithExpenses()
+            ' Flat rates 14 + 64.9 (of which 14 + 59 tax-free), deductions -35.40, receipts 100 private and 30 by Visa.
+            For Each Total As String() In {({"LabValueTotal", "78.90 €"}), ({"LabValueUntaxed", "73.00 €"}), ({"LabValueTaxable", "5.90 €"}),
+                                           ({"LabValueTotReductions", "-35.40 €"}), ({"LabValueReceipts", "130.00 €"}), ({"LabValueTotPayments", "100.00 €"}),
+                                           ({"LabValueTotExpenses", "43.50 €"}), ({"LabValueTotCost", "173.50 €"}), ({"LabValuePayout", "143.50 €"})}
+                Assert.Equal(Total(1), Text(Main.MyExpenses, Total(0)))
+            Next
         End Using
     End Sub
 End Class
