@@ -60,23 +60,43 @@ Public Class ExpensesTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
     End Sub
 
-    ''' <summary>Types a value into a grid cell as a user does, through its editing control.</summary>
+    ''' <summary>
+    ''' Types a value into a grid cell as a user does, through its editing control; a message box
+    ''' shown for a refused value is closed and fails the test.
+    ''' </summary>
     Private Shared Sub TypeCell(G As DataGridView, Row As Integer, Column As Integer, Value As String)
         G.CurrentCell = G.Rows(Row).Cells(Column)
         G.BeginEdit(True)
         G.EditingControl.Text = Value
-        Assert.True(G.EndEdit())
+        Dim Refused As Boolean
+        Using Tim As New Timer With {.Interval = 50}
+            AddHandler Tim.Tick, Sub()
+                                     For Each F As Form In Application.OpenForms.Cast(Of Form).Where(Function(M) M.GetType().Name = "MessageBoxForm").ToList()
+                                         Refused = True
+                                         F.Close()
+                                     Next
+                                 End Sub
+            Tim.Start()
+            G.EndEdit()
+        End Using
+        Assert.False(Refused, Value & " was refused")
     End Sub
 
     ''' <summary>Shows FrmEditExpenses through the view's New or Edit button and runs the user's steps in it.</summary>
     Private Shared Sub InDialog(Main As FrmMain, Button As String, Steps As Action(Of FrmEditExpenses))
         Dim Shown As Boolean
+        Dim Failure As Exception = Nothing
         WhenShown("FrmEditExpenses", Sub(F)
                                          Shown = True
-                                         Steps(CType(F, FrmEditExpenses))
+                                         Try
+                                             Steps(CType(F, FrmEditExpenses))
+                                         Catch Ex As Exception
+                                             Failure = Ex
+                                         End Try
                                          If F.Visible Then F.Close()
                                      End Sub)
         Click(Main.MyExpenses, Button)
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
         Assert.True(Shown)
     End Sub
 
@@ -227,7 +247,7 @@ Public Class ExpensesTests
             Assert.Equal(2, Info.Length)
             Using Page1 As New Bitmap(Info(0).Image)
                 ' The line above the table headers spans the page (55 units from the top).
-                Assert.Contains(Enumerable.Range(50, 15), Function(Y) Page1.GetPixel(700, Y).GetBrightness() < 0.5F)
+                Assert.Contains(Enumerable.Range(52, 7), Function(Y) Page1.GetPixel(300, Y).GetBrightness() < 0.5F)
             End Using
 
             For Each D As DsWorktime.DocumentsRow In AppDataSet.Documents.ToList()
