@@ -452,7 +452,7 @@ Public Class UcAdministration
         ' disabled.
         DtUserRecords = GetUserRecordsTable(MyLimit)
         If DtUserRecords IsNot Nothing Then
-            DgvUserRecords.DataSource = DtUserRecords
+            DgvUserRecords.DataSource = New BindingSource(DtUserRecords, "") ' its own CurrencyManager, so the rebind in DataSourceChanged does not leave Mono a second one adding rows
             Cursor.Current = Cursors.Default
 
             If DtUserRecords.Rows.Count > 0 Then
@@ -621,7 +621,7 @@ Public Class UcAdministration
 
         DtExpenseRates = GetExpenseRatesTable()
         If DtExpenseRates IsNot Nothing Then
-            DgvExpenseRates.DataSource = DtExpenseRates
+            DgvExpenseRates.DataSource = New BindingSource(DtExpenseRates, "") ' its own CurrencyManager, so the rebind in DataSourceChanged does not leave Mono a second one adding rows
             ButNewExpenseRate.Enabled = True
             ButUpdateExpenseRate.Enabled = True
             ButExcelExpenseRates.Enabled = True
@@ -780,7 +780,7 @@ Public Class UcAdministration
                 .Sort = "Ph_Date"
                 .RowFilter = "Ph_State=" & CmbState.SelectedIndex.ToString
             End With
-            DgvPublicHolidays.DataSource = DvPublicHolday
+            DgvPublicHolidays.DataSource = New BindingSource(DvPublicHolday, "") ' its own CurrencyManager, so the rebind in DataSourceChanged does not leave Mono a second one adding rows
 
             ButNewPublicHoliday.Enabled = True
             ButUpdatePublicHoliday.Enabled = True

@@ -150,6 +150,7 @@ Public Class ServerTests
             Dim Rates As DataGridView = Field(Of DataGridView)(Admin, "DgvExpenseRates")
             Rates.Rows(0).Cells(4).Value = 29.5D
             Click(Admin, "ButNewExpenseRate")
+            Assert.Equal(2, Rates.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow))
             Rates.EndEdit()
             Rates.CurrentRow.Cells(1).Value = "Italien"
             AnswerOK()
