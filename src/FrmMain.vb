@@ -309,7 +309,7 @@ Public Class FrmMain
 			AutoUpdaterDotNET.AutoUpdater.DownloadPath = System.IO.Path.GetTempPath
 			AutoUpdaterDotNET.AutoUpdater.ClearAppDirectory = False
 			AutoUpdaterDotNET.AutoUpdater.TopMost = True
-			AutoUpdaterDotNET.AutoUpdater.Start("ftp://updates.example/Worktime3/worktime3.xml", New NetworkCredential("<ftp-user>", "<ftp-password>"), Nothing)
+			AutoUpdaterDotNET.AutoUpdater.Start(My.Settings.UpdateUrl, New NetworkCredential("<ftp-user>", "<ftp-password>"), Nothing)
 		End If
 
 		If Not BgwOnlindeUpdate.IsBusy Then

@@ -243,14 +243,37 @@ Public Class FrameTests
     End Sub
 
     <Fact>
-    Public Sub Job29_UpdateTimerFiresOnceAfterStartAndSkipsTheCheckOffline()
+    Public Sub Job29_UpdateTimerFiresOnceAfterStartAndChecksForANewerVersionOnline()
         Using Main As FrmMain = StartProgram()
             Dim Timer As Timer = Field(Of Timer)(Main, "TimOnlineUpdate")
             Assert.True(Timer.Enabled)
             Assert.Equal(10000, Timer.Interval)
-            Main.IsNetworkAvailable = False
+            File.WriteAllText(New Uri(Worktime_3.My.Settings.UpdateUrl).LocalPath, "<item><version>99.0.0.0</version></item>")
+            Dim Told As String = Nothing
+            WhenShown("MessageBoxForm", Sub(F)
+                                            Told = CStr(F.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(F))
+                                            F.DialogResult = DialogResult.OK
+                                        End Sub)
+            Main.IsNetworkAvailable = True
             RaiseTick(Timer)
             Assert.False(Timer.Enabled)
+            Dim Until As Date = Now.AddSeconds(10)
+            Do While Told Is Nothing AndAlso Now < Until
+                Pump()
+            Loop
+            Assert.Contains("99.0.0.0", Told)
+
+            ' Offline the tick checks nothing.
+            Told = Nothing
+            Using Watch As Timer = WhenShown("MessageBoxForm", Sub(F)
+                                                                  Told = "shown"
+                                                                  F.DialogResult = DialogResult.OK
+                                                              End Sub)
+                Main.IsNetworkAvailable = False
+                RaiseTick(Timer)
+                Pump(500)
+            End Using
+            Assert.Null(Told)
             Do While Field(Of ComponentModel.BackgroundWorker)(Main, "BgwOnlindeUpdate").IsBusy
                 Pump()
             Loop

@@ -45,6 +45,8 @@ Friend Module TestEnvironment
         Worktime_3.My.Settings.DB_UserName = "worktime"
         Worktime_3.My.Settings.DB_Password = dbPassword
         Worktime_3.My.Settings.DB_DatabaseName = TestDatabase
+        ' The update check reads a local file, never an outside address.
+        Worktime_3.My.Settings("UpdateUrl") = New Uri(Path.Combine(GetApplicationDataFolder(), "update.xml")).AbsoluteUri
     End Sub
 
     ''' <summary>Creates the main form through the program's own start and shows it.</summary>
@@ -84,8 +86,9 @@ Friend Module TestEnvironment
     ''' <summary>
     ''' Runs answer on the first open form of type T (a dialog or message box shown modally by the
     ''' code under test) as soon as it shows. Message boxes are matched by typeName "MessageBoxForm".
+    ''' Disposing the returned timer stops the watch.
     ''' </summary>
-    Public Sub WhenShown(typeName As String, answer As Action(Of Form))
+    Public Function WhenShown(typeName As String, answer As Action(Of Form)) As Timer
         Dim Tim As New Timer With {.Interval = 50}
         AddHandler Tim.Tick, Sub()
                                  For Each F As Form In Application.OpenForms
@@ -98,7 +101,8 @@ Friend Module TestEnvironment
                                  Next
                              End Sub
         Tim.Start()
-    End Sub
+        Return Tim
+    End Function
 
     ''' <summary>Drops and creates the server tables from the shipped schema file.</summary>
     Public Sub CreateServerDatabase()
