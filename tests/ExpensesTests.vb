@@ -24,9 +24,6 @@ Public Class ExpensesTests
         AddReceipt(2, Day1, 1, 0, 30)
         AppDataSet.AcceptChanges()
         Dim Main As FrmMain = New TestApplication().CreateMainForm()
-        ' The program's culture is set in FrmMain's constructor; a started program creates its
-        ' data set after that, while the tests created it before.
-        AppDataSet.Locale = Globalization.CultureInfo.CurrentCulture
         Main.Show()
         Pump()
         Open(Main, NavigationEventArgs.EventResult.Expenses)
@@ -44,16 +41,6 @@ Public Class ExpensesTests
     Private Shared Function Text(Owner As Object, Name As String) As String
         Return Field(Of Control)(Owner, Name).Text
     End Function
-
-    Private Shared Sub Click(Owner As Object, Name As String)
-        Dim Item As Object = Field(Of Object)(Owner, Name)
-        If TypeOf Item Is Button Then CType(Item, Button).PerformClick() Else CType(Item, ToolStripItem).PerformClick()
-    End Sub
-
-    Private Shared Sub Open(Main As FrmMain, View As NavigationEventArgs.EventResult)
-        GetType(FrmMain).GetMethod("MyNavigation_NavigationSelectionChange", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Main, {Main, New NavigationEventArgs(View)})
-        Pump(200)
-    End Sub
 
     Private Shared Sub ClickLink(Owner As Object, Name As String)
         Dim Link As LinkLabel = Field(Of LinkLabel)(Owner, Name)

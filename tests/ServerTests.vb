@@ -22,11 +22,6 @@ Public Class ServerTests
         Loop
     End Sub
 
-    Private Shared Sub Click(owner As Object, name As String)
-        Field(Of Button)(owner, name).PerformClick()
-        Pump()
-    End Sub
-
     ''' <summary>Answers the next message box with OK, and the one after it too when asked.</summary>
     Private Shared Sub AnswerOK(Optional count As Integer = 1)
         WhenShown("MessageBoxForm", Sub(F)

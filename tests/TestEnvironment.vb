@@ -24,9 +24,15 @@ End Class
 Friend Module TestEnvironment
     Public ReadOnly TestDatabase As String = If(Environment.GetEnvironmentVariable("WT3_TEST_DB"), "worktime3_test")
 
-    ''' <summary>Empties the data set, deletes the data file and resets the settings.</summary>
+    ''' <summary>
+    ''' Empties the data set, deletes the data file and resets the settings. The thread and the data
+    ''' set take on the program's culture (en-GB, App_Language 1) before any row is added: FrmMain
+    ''' sets it only when made, and date filters that the code writes as text must parse.
+    ''' </summary>
     Public Sub ResetProgram(Optional dbPassword As String = "")
         CloseOpenForms()
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture("en-GB")
+        AppDataSet.Locale = Threading.Thread.CurrentThread.CurrentCulture
         AppDataSet.Clear()
         AppDataSet.AcceptChanges()
         DatasetDoNotSave = False
@@ -64,6 +70,19 @@ Friend Module TestEnvironment
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         Loop While Now < Until
+    End Sub
+
+    ''' <summary>Opens a view as the navigation panel's button does.</summary>
+    Public Sub Open(main As FrmMain, view As NavigationEventArgs.EventResult)
+        GetType(FrmMain).GetMethod("MyNavigation_NavigationSelectionChange", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, {main, New NavigationEventArgs(view)})
+        Pump(200)
+    End Sub
+
+    ''' <summary>Clicks a button or a menu item of a form or view.</summary>
+    Public Sub Click(owner As Object, name As String)
+        Dim Item As Object = Field(Of Object)(owner, name)
+        If TypeOf Item Is Button Then CType(Item, Button).PerformClick() Else CType(Item, ToolStripItem).PerformClick()
+        Pump()
     End Sub
 
     Public Sub CloseOpenForms()

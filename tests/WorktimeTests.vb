@@ -16,19 +16,8 @@ Public Class WorktimeTests
     End Sub
 
     ''' <summary>Writes the data file with the user row and the given days, then starts the program on it.</summary>
-    ''' <summary>
-    ''' Resets the program and takes on its culture (en-GB, App_Language 1) before any row is added:
-    ''' FrmMain sets it only when made, each test starts in the runner's culture, and a date filter
-    ''' that the code builds as text (GetRemainingHolidays) and leaves on the table must parse later.
-    ''' </summary>
-    Private Shared Sub Reset()
-        ResetProgram()
-        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.CreateSpecificCulture("en-GB")
-        AppDataSet.Locale = Threading.Thread.CurrentThread.CurrentCulture
-    End Sub
-
     Private Shared Function StartWith(Seed As Action) As FrmMain
-        Reset()
+        ResetProgram()
         T("User").Rows.Add(1, "Org", "P-5", "Helper Five", "1", "h5@mail.example", "X 5", "0730", "1615", "0730", "1445", 0.75D, 30D, 30D, 1)
         Seed()
         SaveAppDataset()
@@ -68,11 +57,6 @@ Public Class WorktimeTests
                 Next
             End Sub)
     End Function
-
-    Private Shared Sub Open(Main As FrmMain, View As NavigationEventArgs.EventResult)
-        GetType(FrmMain).GetMethod("MyNavigation_NavigationSelectionChange", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Main, {Main, New NavigationEventArgs(View)})
-        Pump(200)
-    End Sub
 
     ''' <summary>Raises a control's protected OnClick or OnLeave, as a click on a check box or link, or leaving a box, does.</summary>
     Private Shared Sub Raise(C As Control, Name As String)
@@ -412,7 +396,7 @@ Public Class WorktimeTests
 
     <Fact>
     Public Sub GetRemainingHolidaysAddsLeavePerYearAndSubtractsHolidays()
-        Reset()
+        ResetProgram()
         T("User").Rows.Add(1, "", "", "", "", "", "", "0730", "1615", "0730", "1445", 0.75D, 30D, 5D, 0)
         AddDay(#12/1/2023#, 6)
         AddDay(#3/3/2025#, 5)
