@@ -778,9 +778,9 @@ Public Class UcAdministration
                 .Table = DtPublicHolidays
                 ' Sorted by date, so a new row dated today moves into date order.
                 .Sort = "Ph_Date"
-                .RowFilter = "Ph_State=" & CmbState.SelectedIndex.ToString
             End With
             DgvPublicHolidays.DataSource = New BindingSource(DvPublicHolday, "") ' its own CurrencyManager, so the rebind in DataSourceChanged does not leave Mono a second one adding rows
+            DvPublicHolday.RowFilter = "Ph_State=" & CmbState.SelectedIndex.ToString ' after the BindingSource, which sets its own empty Filter on the view under Mono
 
             ButNewPublicHoliday.Enabled = True
             ButUpdatePublicHoliday.Enabled = True

@@ -127,10 +127,12 @@ Public Class ServerTests
             Click(Admin, "WtbDeleteUserRecords")
             Assert.Equal(0L, ServerScalar("SELECT COUNT(*) FROM UserData"))
 
-            ' Public holidays of state 1: a new one and a changed name.
+            ' Public holidays: Get shows those of the chosen state 0 (none); then state 1 gets a new
+            ' one and a changed name.
             Click(Admin, "WtbGetPublicHolidays")
-            Field(Of ComboBox)(Admin, "CmbState").SelectedIndex = 1
             Dim Holidays As DataGridView = Field(Of DataGridView)(Admin, "DgvPublicHolidays")
+            Assert.Equal({0, 0}, {Holidays.Rows.Cast(Of DataGridViewRow).Count(Function(R) Not R.IsNewRow), CInt(Field(Of Label)(Admin, "LabPublicHolidaysCount").Text)})
+            Field(Of ComboBox)(Admin, "CmbState").SelectedIndex = 1
             Holidays.Rows(0).Cells(2).Value = "New Year"
             Click(Admin, "ButNewPublicHoliday")
             Holidays.EndEdit()
