@@ -125,8 +125,11 @@ Public Class PrintWorktime
         ' PrintableArea is reported in portrait orientation even on a landscape page, so its
         ' Height is the horizontal extent. MyHight is used as the drawing width and MyWidth as the
         ' drawing height.
-        Dim MyHight As Single = e.PageSettings.PrintableArea.Height - (MyX * 2)
-        Dim MyWidth As Single = e.PageSettings.PrintableArea.Width - (MyY * 2)
+        ' Mono reports an empty PrintableArea and no hard margins; the paper size, likewise in
+        ' portrait orientation, stands in for it there.
+        Dim Printable As RectangleF = If(e.PageSettings.PrintableArea.IsEmpty, New RectangleF(0, 0, e.PageSettings.PaperSize.Width, e.PageSettings.PaperSize.Height), e.PageSettings.PrintableArea)
+        Dim MyHight As Single = Printable.Height - (MyX * 2)
+        Dim MyWidth As Single = Printable.Width - (MyY * 2)
 
 
         'Draw Frame around the printable area

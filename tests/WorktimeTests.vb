@@ -237,7 +237,12 @@ Public Class WorktimeTests
             Dim Previewed As Boolean
             WhenShown("PrintPreviewDialog", Sub(F)
                                                 Pump(1500)
-                                                Previewed = True
+                                                ' The page as previewed has the signature line 20 above the frame's bottom (827).
+                                                Dim Pages As New Printing.PreviewPrintController
+                                                CType(F, PrintPreviewDialog).Document.PrintController = Pages
+                                                CType(F, PrintPreviewDialog).Document.Print()
+                                                Dim Page As Bitmap = CType(Pages.GetPreviewPageInfo()(0).Image, Bitmap)
+                                                Previewed = Enumerable.Range(800, 15).Any(Function(Y) Page.GetPixel(780, Y).GetBrightness() < 0.5)
                                                 F.Close()
                                             End Sub)
             Field(Of Button)(Main.MyWorktime, "WtbPreview").PerformClick()
