@@ -445,7 +445,7 @@ Partial Class FrmEditWorktime
         Me.LabDE200.Location = New System.Drawing.Point(241, 125)
         Me.LabDE200.Margin = New System.Windows.Forms.Padding(1)
         Me.LabDE200.Name = "LabDE200"
-        Me.LabDE200.Size = New System.Drawing.Size(45, 18)
+        Me.LabDE200.Size = New System.Drawing.Size(45, 19)
         Me.LabDE200.TabIndex = 20
         Me.LabDE200.Text = "0,00"
         Me.LabDE200.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -457,7 +457,7 @@ Partial Class FrmEditWorktime
         Me.LabDE100.Location = New System.Drawing.Point(194, 125)
         Me.LabDE100.Margin = New System.Windows.Forms.Padding(1)
         Me.LabDE100.Name = "LabDE100"
-        Me.LabDE100.Size = New System.Drawing.Size(45, 18)
+        Me.LabDE100.Size = New System.Drawing.Size(45, 19)
         Me.LabDE100.TabIndex = 19
         Me.LabDE100.Text = "0,00"
         Me.LabDE100.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -469,7 +469,7 @@ Partial Class FrmEditWorktime
         Me.LabDE050.Location = New System.Drawing.Point(147, 125)
         Me.LabDE050.Margin = New System.Windows.Forms.Padding(1)
         Me.LabDE050.Name = "LabDE050"
-        Me.LabDE050.Size = New System.Drawing.Size(45, 18)
+        Me.LabDE050.Size = New System.Drawing.Size(45, 19)
         Me.LabDE050.TabIndex = 18
         Me.LabDE050.Text = "0,00"
         Me.LabDE050.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -481,7 +481,7 @@ Partial Class FrmEditWorktime
         Me.LabDE025.Location = New System.Drawing.Point(100, 125)
         Me.LabDE025.Margin = New System.Windows.Forms.Padding(1)
         Me.LabDE025.Name = "LabDE025"
-        Me.LabDE025.Size = New System.Drawing.Size(45, 18)
+        Me.LabDE025.Size = New System.Drawing.Size(45, 19)
         Me.LabDE025.TabIndex = 17
         Me.LabDE025.Text = "0,00"
         Me.LabDE025.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -492,7 +492,7 @@ Partial Class FrmEditWorktime
         Me.LabD200.Location = New System.Drawing.Point(242, 110)
         Me.LabD200.Margin = New System.Windows.Forms.Padding(1, 2, 1, 1)
         Me.LabD200.Name = "LabD200"
-        Me.LabD200.Size = New System.Drawing.Size(45, 13)
+        Me.LabD200.Size = New System.Drawing.Size(45, 14)
         Me.LabD200.TabIndex = 15
         Me.LabD200.Text = "200%"
         Me.LabD200.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -503,7 +503,7 @@ Partial Class FrmEditWorktime
         Me.LabD100.Location = New System.Drawing.Point(195, 110)
         Me.LabD100.Margin = New System.Windows.Forms.Padding(1, 2, 1, 1)
         Me.LabD100.Name = "LabD100"
-        Me.LabD100.Size = New System.Drawing.Size(45, 13)
+        Me.LabD100.Size = New System.Drawing.Size(45, 14)
         Me.LabD100.TabIndex = 14
         Me.LabD100.Text = "100%"
         Me.LabD100.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -514,7 +514,7 @@ Partial Class FrmEditWorktime
         Me.LabD050.Location = New System.Drawing.Point(148, 110)
         Me.LabD050.Margin = New System.Windows.Forms.Padding(1, 2, 1, 1)
         Me.LabD050.Name = "LabD050"
-        Me.LabD050.Size = New System.Drawing.Size(45, 13)
+        Me.LabD050.Size = New System.Drawing.Size(45, 14)
         Me.LabD050.TabIndex = 13
         Me.LabD050.Text = "50%"
         Me.LabD050.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -525,7 +525,7 @@ Partial Class FrmEditWorktime
         Me.LabD025.Location = New System.Drawing.Point(102, 110)
         Me.LabD025.Margin = New System.Windows.Forms.Padding(3, 2, 1, 1)
         Me.LabD025.Name = "LabD025"
-        Me.LabD025.Size = New System.Drawing.Size(45, 13)
+        Me.LabD025.Size = New System.Drawing.Size(45, 14)
         Me.LabD025.TabIndex = 12
         Me.LabD025.Text = "25%"
         Me.LabD025.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -536,7 +536,7 @@ Partial Class FrmEditWorktime
         Me.LabDEOvertime.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEOvertime.Location = New System.Drawing.Point(241, 84)
         Me.LabDEOvertime.Name = "LabDEOvertime"
-        Me.LabDEOvertime.Size = New System.Drawing.Size(45, 18)
+        Me.LabDEOvertime.Size = New System.Drawing.Size(45, 19)
         Me.LabDEOvertime.TabIndex = 11
         Me.LabDEOvertime.Text = "0,00"
         Me.LabDEOvertime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -557,7 +557,7 @@ Partial Class FrmEditWorktime
         Me.LabDEWorkTime.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEWorkTime.Location = New System.Drawing.Point(241, 62)
         Me.LabDEWorkTime.Name = "LabDEWorkTime"
-        Me.LabDEWorkTime.Size = New System.Drawing.Size(45, 18)
+        Me.LabDEWorkTime.Size = New System.Drawing.Size(45, 19)
         Me.LabDEWorkTime.TabIndex = 9
         Me.LabDEWorkTime.Text = "20,00"
         Me.LabDEWorkTime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -568,7 +568,7 @@ Partial Class FrmEditWorktime
         Me.LabDEEnd.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEEnd.Location = New System.Drawing.Point(151, 62)
         Me.LabDEEnd.Name = "LabDEEnd"
-        Me.LabDEEnd.Size = New System.Drawing.Size(45, 18)
+        Me.LabDEEnd.Size = New System.Drawing.Size(45, 19)
         Me.LabDEEnd.TabIndex = 8
         Me.LabDEEnd.Text = "24:00"
         Me.LabDEEnd.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -579,7 +579,7 @@ Partial Class FrmEditWorktime
         Me.LabDEFrom.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEFrom.Location = New System.Drawing.Point(100, 62)
         Me.LabDEFrom.Name = "LabDEFrom"
-        Me.LabDEFrom.Size = New System.Drawing.Size(45, 18)
+        Me.LabDEFrom.Size = New System.Drawing.Size(45, 19)
         Me.LabDEFrom.TabIndex = 7
         Me.LabDEFrom.Text = "00:00"
         Me.LabDEFrom.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -600,7 +600,7 @@ Partial Class FrmEditWorktime
         Me.LabDEDayType.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEDayType.Location = New System.Drawing.Point(100, 40)
         Me.LabDEDayType.Name = "LabDEDayType"
-        Me.LabDEDayType.Size = New System.Drawing.Size(186, 18)
+        Me.LabDEDayType.Size = New System.Drawing.Size(186, 19)
         Me.LabDEDayType.TabIndex = 5
         Me.LabDEDayType.Text = "Sunday"
         Me.LabDEDayType.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -621,7 +621,7 @@ Partial Class FrmEditWorktime
         Me.LabDEDate.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEDate.Location = New System.Drawing.Point(211, 18)
         Me.LabDEDate.Name = "LabDEDate"
-        Me.LabDEDate.Size = New System.Drawing.Size(75, 18)
+        Me.LabDEDate.Size = New System.Drawing.Size(75, 19)
         Me.LabDEDate.TabIndex = 3
         Me.LabDEDate.Text = "19.03.1960"
         Me.LabDEDate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -632,7 +632,7 @@ Partial Class FrmEditWorktime
         Me.LabDEDay.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEDay.Location = New System.Drawing.Point(146, 18)
         Me.LabDEDay.Name = "LabDEDay"
-        Me.LabDEDay.Size = New System.Drawing.Size(40, 18)
+        Me.LabDEDay.Size = New System.Drawing.Size(40, 19)
         Me.LabDEDay.TabIndex = 2
         Me.LabDEDay.Text = "Di"
         Me.LabDEDay.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -643,7 +643,7 @@ Partial Class FrmEditWorktime
         Me.LabDEKw.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.LabDEKw.Location = New System.Drawing.Point(100, 18)
         Me.LabDEKw.Name = "LabDEKw"
-        Me.LabDEKw.Size = New System.Drawing.Size(40, 18)
+        Me.LabDEKw.Size = New System.Drawing.Size(40, 19)
         Me.LabDEKw.TabIndex = 1
         Me.LabDEKw.Text = "55"
         Me.LabDEKw.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -159,6 +159,12 @@ Public Class WorktimeTests
                     Assert.Equal("18:45", EndBox.Text)
                     EndBox.TextTime = "1915"
                     Raise(EndBox, "OnLeave")
+                    ' Each label of the details box draws its text (dark pixels inside its border).
+                    For Each L As Label In Field(Of GroupBox)(F, "GbDetails").Controls
+                        Dim Bmp As New Bitmap(L.Width, L.Height)
+                        L.DrawToBitmap(Bmp, L.ClientRectangle)
+                        Assert.True(Enumerable.Range(2, L.Width - 4).Any(Function(X) Enumerable.Range(2, L.Height - 4).Any(Function(Y) Bmp.GetPixel(X, Y).GetBrightness < 0.3)), L.Name)
+                    Next
                     Field(Of Button)(F, "WtbSaveClose").PerformClick()
                 End Sub)
             Field(Of Button)(Main.MyWorktime, "WtbEdit").PerformClick()
