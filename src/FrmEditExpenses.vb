@@ -680,6 +680,22 @@ Partial Public Class FrmEditExpenses : Inherits Form
     End Sub
 
     ''' <summary>
+    ''' The grid parses the amount as Decimal, which refuses the € sign of its format "0.00 €" and of
+    ''' an amount copied in the exchange-rate window, so the amount's editing box drops the sign.
+    ''' </summary>
+    Private Sub DgvDocuments_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles DgvDocuments.EditingControlShowing
+        RemoveHandler e.Control.TextChanged, AddressOf DocumentsEditingControl_TextChanged
+        AddHandler e.Control.TextChanged, AddressOf DocumentsEditingControl_TextChanged
+        DocumentsEditingControl_TextChanged(e.Control, EventArgs.Empty)
+    End Sub
+
+    Private Sub DocumentsEditingControl_TextChanged(sender As Object, e As EventArgs)
+        If CType(sender, Control).Text.Contains("€") AndAlso DgvDocuments.CurrentCell.ColumnIndex.Equals(4) Then
+            CType(sender, Control).Text = CType(sender, Control).Text.Replace("€", "").Trim
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Shows a message box instead of the grid's default error dialog.
     ''' </summary>
     Private Sub DgvDocuments_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DgvDocuments.DataError

@@ -131,7 +131,8 @@ Public Class ExpensesTests
                                          Click(F, "WtbNew")
                                          TypeCell(Docs, 1, 1, "Taxi")
                                          Docs.Rows(1).Cells(2).Value = MyDocumentKinds(1)
-                                         TypeCell(Docs, 1, 4, "25")
+                                         ' An amount with the € sign, as shown or as the exchange-rate window copies it.
+                                         TypeCell(Docs, 1, 4, "25.00 €")
                                          Click(F, "WtbSaveNew")
                                          Field(Of ClTimebox)(F, "ClFrom").TextTime = "0"
                                          Click(F, "WtbNextTap")
