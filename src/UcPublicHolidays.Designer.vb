@@ -33,7 +33,7 @@ Partial Class UcPublicHolidays
         Me.PanBridgeDays = New System.Windows.Forms.Panel()
         Me.GbOwnHolidays = New System.Windows.Forms.GroupBox()
         Me.LabOwnHolidays = New System.Windows.Forms.Label()
-        Me.DgvOwnHolidays = New System.Windows.Forms.DataGridView()
+        Me.DgvOwnHolidays = New Worktime_3.OwnHolidaysGrid()
         Me.TlpPublicHolidays.SuspendLayout()
         Me.GbPublicHolidays.SuspendLayout()
         CType(Me.DgvPublicHolidays, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -235,7 +235,7 @@ Partial Class UcPublicHolidays
     Friend WithEvents GbBridgeDays As GroupBox
     Friend WithEvents PanBridgeDays As Panel
     Friend WithEvents GbOwnHolidays As GroupBox
-    Friend WithEvents DgvOwnHolidays As DataGridView
+    Friend WithEvents DgvOwnHolidays As OwnHolidaysGrid
     Friend WithEvents LabOwnHolidays As Label
     Friend WithEvents LabStateValue As Label
     Friend WithEvents WtbPickUpOnline As Wt3_Button.WorktimeButton

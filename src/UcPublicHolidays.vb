@@ -463,17 +463,37 @@ Public Class UcPublicHolidays
                 Dim newDate As Date
                 ' Text that does not parse as a date, a cleared cell included, is rejected.
                 ' e.Cancel keeps the cell in edit mode until a valid date is entered. Only column
-                ' 1 is checked here.
-                If Not Date.TryParse(e.FormattedValue.ToString, newDate) Then
+                ' 1 is checked here. The typed text is read from the cell, as Mono passes the date
+                ' it parsed in FormattedValue (a cleared cell as 1 January 0001).
+                If Not Date.TryParse(DgvOwnHolidays.CurrentCell.EditedFormattedValue.ToString, newDate) Then
                     MessageBox.Show(My.Resources.Language.Msg_DateFormat,
                                 My.Application.Info.Title,
                                 MessageBoxButtons.OK,
                                 MessageBoxIcon.Error)
                     e.Cancel = True
+                ElseIf DgvOwnHolidays.Rows(e.RowIndex).DataBoundItem Is Nothing Then
+                    ' Under Mono the new row has no data row behind it (see OwnHolidaysGrid): the
+                    ' typed holiday is added once Mono is done with the cell, and its name cell is
+                    ' made current. A date already listed is only made current.
+                    e.Cancel = True
+                    BeginInvoke(Sub()
+                                    DgvOwnHolidays.CancelEdit()
+                                    DgvOwnHolidays.Focus()
+                                    If AppDataSet.OwnHolidays.FindByOh_Date(newDate) Is Nothing Then AppDataSet.OwnHolidays.AddOwnHolidaysRow(newDate, Nothing)
+                                    DgvOwnHolidays.CurrentCell = DgvOwnHolidays.Rows(MyOwnHolidays.Find(newDate)).Cells(2)
+                                End Sub)
                 End If
 
         End Select
 
+    End Sub
+    Private Sub DgvOwnHolidays_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DgvOwnHolidays.DataError
+        ' Mono parses a typed date before CellValidating, so a text that is no date is refused
+        ' here, as is a name typed into the new row before its date; the cell stays in edit mode.
+        MessageBox.Show(My.Resources.Language.Msg_DateFormat,
+                        My.Application.Info.Title,
+                        MessageBoxButtons.OK,
+                        MessageBoxIcon.Error)
     End Sub
     Private Sub DgvOwnHolidays_Click(sender As Object, e As EventArgs) Handles DgvOwnHolidays.Click
         MyBase.OnClick(e)
@@ -484,5 +504,22 @@ Public Class UcPublicHolidays
         ' This control fetches nothing itself; whoever handles ManualOnlineUpdate carries out the
         ' update.
         RaiseEvent ManualOnlineUpdate(Me, New EventArgs)
+    End Sub
+End Class
+
+''' <summary>
+''' The own-holidays grid. Mono's DataGridView adds a data row in OnUserAddedRow whenever its
+''' current cell reaches the new row, also when it moves the cell there itself: right after
+''' adding, as its CurrencyManager moves to the added row, and after ending or cancelling an
+''' edit in it. Each further add ended the row before, still empty. So the new row stays the
+''' grid's own; UcPublicHolidays adds the holiday once its date is typed.
+''' </summary>
+Public Class OwnHolidaysGrid
+    Inherits DataGridView
+
+    Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        ' Entering the new row moved Mono's CurrencyManager to the last data row, and the current
+        ' cell went with it; it is put back. (.NET raises this once a cell of the row is edited.)
+        If Not IsCurrentCellInEditMode AndAlso CurrentCellAddress.Y <> NewRowIndex Then CurrentCell = Rows(NewRowIndex).Cells(CurrentCellAddress.X)
     End Sub
 End Class

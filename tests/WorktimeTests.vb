@@ -340,6 +340,7 @@ Public Class WorktimeTests
                                                T("PubHoliday").Rows.Add(#10/14/2025#, "Test Tuesday")   ' Tuesday: Monday 13 October
                                                T("PubHoliday").Rows.Add(#6/9/2025#, "Whit Monday")      ' Monday: none
                                                T("OwnHolidays").Rows.Add(#6/5/2025#, "Company day")
+                                               T("OwnHolidays").Rows.Add(#8/1/2025#, "Summer party")
                                            End Sub)
             Open(Main, NavigationEventArgs.EventResult.PublicHolidays)
             Dim V As UcPublicHolidays = Main.MyPublicHolidays
@@ -350,12 +351,32 @@ Public Class WorktimeTests
             Dim Bridges As String() = Field(Of Panel)(V, "PanBridgeDays").Controls.Cast(Of Control).Select(Function(L) L.Text).ToArray()
             Assert.Equal({#5/2/2025#.ToLongDateString & " (1.5. Labour Day)", #10/13/2025#.ToLongDateString & " (14.10. Test Tuesday)"}, Bridges)
 
-            ' An own holiday renamed in its grid is kept in the data.
+            ' An own holiday typed into the grid's new row: a text that is no date is refused with a
+            ' message, then date, name and on to another row. It is added once and kept at exit.
             Dim Own As DataGridView = Field(Of DataGridView)(V, "DgvOwnHolidays")
-            Assert.Equal("Company day", Own.Rows(0).Cells(2).Value)
-            Own.Rows(0).Cells(2).Value = "Company outing"
+            Own.CurrentCell = Own.Rows(Own.NewRowIndex).Cells(1)
+            Own.BeginEdit(True)
+            Own.EditingControl.Text = "31/02/2026"
+            Dim Refused As Boolean
+            Using Watch As Timer = WhenShown("MessageBoxForm", Sub(M)
+                                                                   Refused = True
+                                                                   M.DialogResult = DialogResult.OK
+                                                               End Sub)
+                Own.EndEdit()
+            End Using
+            Assert.True(Refused)
+            Own.EditingControl.Text = "12/06/2025"
             Own.EndEdit()
-            Assert.Equal("Company outing", T("OwnHolidays").Rows.Find(#6/5/2025#)("Oh_Name"))
+            Pump()
+            Assert.Equal(New Point(2, 1), Own.CurrentCellAddress)
+            Own.BeginEdit(True)
+            Own.EditingControl.Text = "Team day"
+            Own.CurrentCell = Own.Rows(0).Cells(2)
+            Assert.Equal(4, Own.Rows.Count)
+            Main.Close()
+            AppDataSet.Clear()
+            LoadAppDataset()
+            Assert.Equal({"05/06/2025 Company day", "01/08/2025 Summer party", "12/06/2025 Team day"}, AppDataSet.OwnHolidays.Select(Function(R) R.Oh_Date.ToShortDateString & " " & R.Oh_Name).ToArray())
         End Using
     End Sub
 
