@@ -477,6 +477,12 @@ Module ModApplication
                                                                             Nothing)
    End Sub
 
+   Public Function GetPrintableArea(Settings As Drawing.Printing.PageSettings) As RectangleF
+      ' Mono reports an empty PrintableArea and no hard margins; the paper size, likewise in
+      ' portrait orientation, stands in for it there.
+      Return If(Settings.PrintableArea.IsEmpty, New RectangleF(0, 0, Settings.PaperSize.Width, Settings.PaperSize.Height), Settings.PrintableArea)
+   End Function
+
    Public Function GetInstalledPrinters() As List(Of String)
       Dim MyPrinters As New List(Of String)
       ' When no printer is installed the list holds one placeholder text, so callers always get at

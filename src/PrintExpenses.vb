@@ -201,9 +201,7 @@ Public Class PrintExpenses
         Dim MarginTop As Single = e.PageSettings.HardMarginY
 
         'Weitere Variablen, die zum positionieren von Elementen auf der Papierseite gebraucht werden
-        ' Mono reports an empty PrintableArea and no hard margins; the paper size, likewise in
-        ' portrait orientation, stands in for it there.
-        Dim Printable As RectangleF = If(e.PageSettings.PrintableArea.IsEmpty, New RectangleF(0, 0, e.PageSettings.PaperSize.Width, e.PageSettings.PaperSize.Height), e.PageSettings.PrintableArea)
+        Dim Printable As RectangleF = GetPrintableArea(e.PageSettings)
         Dim PrintHeight As Single = (Printable.Height - (MarginLeft * 2))
         ' PrintHeight serves as the horizontal extent of the frame and PrintWidth as the vertical
         ' one; every rectangle and line below uses them that way. Example: a printable Height of

@@ -125,9 +125,7 @@ Public Class PrintWorktime
         ' PrintableArea is reported in portrait orientation even on a landscape page, so its
         ' Height is the horizontal extent. MyHight is used as the drawing width and MyWidth as the
         ' drawing height.
-        ' Mono reports an empty PrintableArea and no hard margins; the paper size, likewise in
-        ' portrait orientation, stands in for it there.
-        Dim Printable As RectangleF = If(e.PageSettings.PrintableArea.IsEmpty, New RectangleF(0, 0, e.PageSettings.PaperSize.Width, e.PageSettings.PaperSize.Height), e.PageSettings.PrintableArea)
+        Dim Printable As RectangleF = GetPrintableArea(e.PageSettings)
         Dim MyHight As Single = Printable.Height - (MyX * 2)
         Dim MyWidth As Single = Printable.Width - (MyY * 2)
 
