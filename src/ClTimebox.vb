@@ -3,6 +3,10 @@ Public Class ClTimebox
 
     Public Sub FormatTime()
 
+        If TextLength >= 2 AndAlso TextLength <= 4 AndAlso Not Me.Text Like New String("#"c, TextLength) Then
+            Me.Text = "00:00"
+        End If
+
         Select Case TextLength
             Case 0
                 Me.Text = "00:00"
@@ -36,7 +40,7 @@ Public Class ClTimebox
                 TmpStr = TmpStr & ":"
                 ' Minutes of 60 or more become 00 and hours are capped at 24, e.g. "2575" gives
                 ' "24:00" and "1875" gives "18:00".
-                If CInt(Microsoft.VisualBasic.Right(Me.Text, 2)) >= 60 Then
+                If TmpStr = "24:" OrElse CInt(Microsoft.VisualBasic.Right(Me.Text, 2)) >= 60 Then
                     TmpStr = TmpStr & "00"
                 Else
                     TmpStr = TmpStr & Microsoft.VisualBasic.Right(Me.Text, 2)
