@@ -103,11 +103,13 @@ Public Class FrmDataBackup
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then
             Me.LabRestoreInfo.Text = My.Resources.Language.App_InProgress & " ..." & vbNewLine &
             My.Resources.Language.App_InProgress & " ..."
+            Dim TempFile As String = ModApplication.GetAppDatasetFile & ".tmp"
+            File.Copy(OpenFileDialog1.FileName, TempFile, True)
             If File.Exists(ModApplication.GetAppDatasetFile) = True Then
                 File.Delete(ModApplication.GetAppDatasetFile)
                 My.Application.DoEvents()
             End If
-            FileCopy(OpenFileDialog1.FileName, ModApplication.GetAppDatasetFile)
+            File.Move(TempFile, ModApplication.GetAppDatasetFile)
             ' Set before exiting so the restored file is not overwritten on shutdown by the data
             ' still held in memory.
             ModApplication.DatasetDoNotSave = True
