@@ -294,8 +294,8 @@ Partial Public Class FrmEditExpenses : Inherits Form
 
         If MyEditMode = False Then 'Neuer Datensatz
             MyText &= " <" & My.Resources.Language.App_RecordNewHours & ">"
-            ' The weekday is taken from today, not from the suggested date.
-            If Now.DayOfWeek = DayOfWeek.Friday Then
+            ' The weekday is taken from the suggested date.
+            If MyEditDate.DayOfWeek = DayOfWeek.Friday Then
                 ' AppDataSet.User must contain at least one row.
                 ClFrom.TextTime = AppDataSet.User.Rows(0).Item("User_WorkStartF").ToString
             Else
@@ -445,8 +445,10 @@ Partial Public Class FrmEditExpenses : Inherits Form
         Dim PageGrafic As Graphics = e.Graphics
 
         'Abstandslinien
-        PageGrafic.DrawLine(New Pen(SystemColors.AppWorkspace, 2), 22, 80, TabPage1.Width - 25, 80)
-        PageGrafic.DrawLine(New Pen(SystemColors.AppWorkspace, 2), 22, 120, TabPage1.Width - 25, 120)
+        Using LinePen As New Pen(SystemColors.AppWorkspace, 2)
+            PageGrafic.DrawLine(LinePen, 22, 80, TabPage1.Width - 25, 80)
+            PageGrafic.DrawLine(LinePen, 22, 120, TabPage1.Width - 25, 120)
+        End Using
 
     End Sub
 
@@ -455,8 +457,10 @@ Partial Public Class FrmEditExpenses : Inherits Form
         Dim PageGrafic As Graphics = e.Graphics
 
         'Abstandslinien
-        PageGrafic.DrawLine(New Pen(SystemColors.AppWorkspace, 2), 22, 53, TabPage1.Width - 25, 53)
-        PageGrafic.DrawLine(New Pen(SystemColors.AppWorkspace, 2), 22, 180, TabPage1.Width - 25, 180)
+        Using LinePen As New Pen(SystemColors.AppWorkspace, 2)
+            PageGrafic.DrawLine(LinePen, 22, 53, TabPage1.Width - 25, 53)
+            PageGrafic.DrawLine(LinePen, 22, 180, TabPage1.Width - 25, 180)
+        End Using
 
     End Sub
 
