@@ -84,6 +84,7 @@ Public Class FrmExchangeRates
         g.DrawLine(WorkspacePen, 12, 52, Me.Width - 28, 52)
         g.DrawLine(WorkspacePen, 12, 154, Me.Width - 28, 154)
         g.DrawLine(WorkspacePen, 12, 192, Me.Width - 28, 192)
+        WorkspacePen.Dispose()
     End Sub
 
     Private Sub FrmExchangeRates_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
@@ -116,7 +117,7 @@ Public Class FrmExchangeRates
         With AppDataSet.ExpenseRates.FindByEx_Id(CShort(CmbChargesRates.SelectedValue))
             LabCurrencyValue.Text = .Item("Ex_Currency").ToString.Trim
         End With
-        If IsNothing(DtExchangeRates) OrElse DtExchangeRates.Rows.Count.Equals(0) Then
+        If IsNothing(DtExchangeRates) OrElse BgwExchangeRates.IsBusy OrElse DtExchangeRates.Rows.Count.Equals(0) Then
             LabCourseDateValue.Text = String.Empty
             LabRateValue.Text = String.Empty
         Else
@@ -273,6 +274,8 @@ Public Class FrmExchangeRates
             End While
         Catch ex As Exception
             e.Cancel = True
+        Finally
+            XtrReader?.Close()
         End Try
     End Sub
 
