@@ -332,14 +332,14 @@ Public Class FrmMain
 	End Sub
 
 	Private Sub BgwOnlindeUpdate_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BgwOnlindeUpdate.RunWorkerCompleted
-		If Not e.Cancelled Then
+		If e.Error Is Nothing AndAlso Not e.Cancelled Then
 			UpdatePublicHolidayTable()
 			UpdateExpenseRatesTable()
 			UpdateFlatRateTable()
 			MyPublicHolidays.CalculateBridgeDays()
 
-			TsslLastUpdate.Text = My.Resources.App_LastUpdate & ": " & My.Settings.DB_LastUpdate.ToString
 			My.Settings.DB_LastUpdate = Now
+			TsslLastUpdate.Text = My.Resources.App_LastUpdate & ": " & My.Settings.DB_LastUpdate.ToString
 			SaveAppDataset()
 			TsslLastUpdate.ForeColor = Color.Green
 			TsslLastUpdate.Image = My.Resources.online_green16
