@@ -43,9 +43,8 @@ Public Class FrmSerialInput
     End Sub
 
     Private Sub FrmSerialInput_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim myPen As New Pen(SystemColors.AppWorkspace, 2)
-
-        Using g As Graphics = e.Graphics
+        Using myPen As New Pen(SystemColors.AppWorkspace, 2)
+            Dim g As Graphics = e.Graphics
             g.DrawLine(myPen, 18, 188, Me.Width - 36, 188)
             g.DrawLine(myPen, 18, 285, 354, 285)
         End Using
@@ -143,6 +142,8 @@ Public Class FrmSerialInput
         MyDate = DateStart
         ' The first user row supplies the default times, so at least one user row must exist.
         MyUserRow = AppDataSet.User.Rows(0)
+        WtbApply.Enabled = False
+        LlCheckPeriod.Enabled = False
 
         'Einträge in der DataTable Worktime anlegen und eintragen
         While MyDate <= DateEnd
