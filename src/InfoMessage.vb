@@ -51,7 +51,7 @@ Public Class InfoMessage
             MyDate = value
             LabDate.Text = value.ToShortDateString & vbCrLf & value.ToShortTimeString
             ' Right-aligns the date 5 px from the edge using the current Width and the label's
-            ' autosized width. It is placed only here and is not moved on resize.
+            ' autosized width. It is placed here and moved again on resize.
             LabDate.Location = New Point(Width - LabDate.Width - 5, 5)
         End Set
     End Property
@@ -105,6 +105,8 @@ Public Class InfoMessage
     Private Sub InfoMessage_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         ' Also runs whenever LabText_TextChanged sets Height, so the rounded clip follows the
         ' grown panel.
+        LabDate.Location = New Point(Width - LabDate.Width - 5, 5)
+        LabText_TextChanged(LabText, EventArgs.Empty)
         Region = Abrunden(Me, 0, 0, Width, Height, 30)
     End Sub
 
@@ -115,7 +117,7 @@ Public Class InfoMessage
     End Sub
     Private Sub LabText_TextChanged(sender As Object, e As EventArgs) Handles LabText.TextChanged
         ' The wrap width leaves 5 px on each side, and a maximum height of 0 means no height
-        ' limit. It uses Width as it is when the text is set.
+        ' limit. It uses the current Width and runs again on resize.
         LabText.MaximumSize = New Size(Width - 10, 0)
         'zwischen Date und Text Abstand 5
         LabText.Location = New Point(5, LabDate.Height + 5)
