@@ -120,6 +120,7 @@ Module ModApplication
 
    Public Sub LoadAppDataset()
       If File.Exists(GetAppDatasetFile) Then
+         Dim LoadEnded As Boolean = False
          Try
             ' BeginLoadData turns off constraint checks and index updates while reading.
             ' EndLoadData turns them back on and can throw if the loaded rows break a constraint,
@@ -133,9 +134,16 @@ Module ModApplication
             For Each Table As DataTable In AppDataSet.Tables
                Table.EndLoadData()
             Next
+            LoadEnded = True
             ' ----------
             File.Copy(GetAppDatasetFile, GetApplicationDataFolder() & "WorkTime3Copy.xml", True)
          Catch ex As Exception
+            If Not LoadEnded Then
+               AppDataSet.Clear()
+               For Each Table As DataTable In AppDataSet.Tables
+                  Table.EndLoadData()
+               Next
+            End If
             MessageBox.Show(ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
             If File.Exists(GetApplicationDataFolder() & "WorkTime3Copy.xml") Then
                Dim infoReader As New System.IO.FileInfo(GetApplicationDataFolder() & "WorkTime3Copy.xml")
@@ -366,6 +374,7 @@ Module ModApplication
       Dim MyRowsCount As Integer = AppDataSet.WorkTime.Rows.Count
       If Not MyRowsCount.Equals(0) Then
          For Each MyDataRow As DataRow In AppDataSet.WorkTime.Rows
+            If MyDataRow.RowState = DataRowState.Deleted Then Continue For
             MyString = MyDataRow("Wt_Note").ToString
             MyRowsCount = MyAutoCompleteStringCollection.IndexOf(MyString)
             If MyRowsCount.Equals(-1) AndAlso MyString.Length > 0 Then
@@ -396,6 +405,7 @@ Module ModApplication
       Dim MyString As String
       If Not AppDataSet.Overtimes.Rows.Count.Equals(0) Then
          For Each MyDataRow As DataRow In AppDataSet.Overtimes.Rows
+            If MyDataRow.RowState = DataRowState.Deleted Then Continue For
             MyString = MyDataRow("Ov_Operation").ToString
             If MyAutoCompleteStringCollection.IndexOf(MyString).Equals(-1) AndAlso MyString.Length > 0 Then
                MyAutoCompleteStringCollection.Add(MyString)
@@ -462,7 +472,9 @@ Module ModApplication
       Else
          ' The next Id is the current maximum plus one, so an Id deleted from the top is handed
          ' out again.
-         Return CInt(AppDataSet.Documents.Compute("MAX(Do_Id)", Nothing)) + 1
+         Dim MaxId As Object = AppDataSet.Documents.Compute("MAX(Do_Id)", Nothing)
+         If IsDBNull(MaxId) Then Return 1
+         Return CInt(MaxId) + 1
       End If
    End Function
 
@@ -542,6 +554,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                MyDatatable.AcceptChanges()
             Catch ex As Exception
+               MyMysqlConnection.Close()
                MyDatatable = Nothing
                MySQLErrorMessageString = ex.Message
             End Try
@@ -575,6 +588,7 @@ Module ModApplication
                Return True
             Catch ex As Exception
                ' Setting the function name and then leaving the function returns False.
+               MyMysqlConnection.Close()
                UpdatePublicHolidaysChanges = False
                MySQLErrorMessageString = ex.Message
             End Try
@@ -599,6 +613,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                MyDatatable.AcceptChanges()
             Catch ex As Exception
+               MyMysqlConnection.Close()
                MyDatatable = Nothing
                MySQLErrorMessageString = ex.Message
             End Try
@@ -626,6 +641,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                Return True
             Catch ex As Exception
+               MyMysqlConnection.Close()
                UpdateExpenseRatesChanges = False
                MySQLErrorMessageString = ex.Message
             End Try
@@ -650,6 +666,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                MyDatatable.AcceptChanges()
             Catch ex As Exception
+               MyMysqlConnection.Close()
                MyDatatable = Nothing
                MySQLErrorMessageString = ex.Message
             End Try
@@ -677,6 +694,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                Return True
             Catch ex As Exception
+               MyMysqlConnection.Close()
                UpdateFlatRateChanges = False
                MySQLErrorMessageString = ex.Message
             End Try
@@ -771,6 +789,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                MyDatatable.AcceptChanges()
             Catch ex As Exception
+               MyMysqlConnection.Close()
                MyDatatable = Nothing
                MySQLErrorMessageString = ex.Message
             End Try
@@ -799,6 +818,7 @@ Module ModApplication
                MyMysqlConnection.Close()
                MyDatatable.AcceptChanges()
             Catch ex As Exception
+               MyMysqlConnection.Close()
                MyDatatable = Nothing
                MySQLErrorMessageString = ex.Message
             End Try
