@@ -22,6 +22,9 @@ Public Class PrintExpenses
     ''' </summary>
     Private WithEvents PDc As New Printing.PrintDocument
 
+    'Kennzeichen für den Beginn eines neuen Druckauftrags
+    Dim NewPrintJob As Boolean
+
     ''' <summary>
     ''' gibt den Wert der Eigenschaft für PrintPreview aus
     ''' bzw. legt ihn fest
@@ -127,6 +130,7 @@ Public Class PrintExpenses
 
             'PrintPreviewDialog anzeigen
             Me.PPD.ShowDialog()
+            Me.PPD.Dispose()
 
         Else
 
@@ -155,6 +159,7 @@ Public Class PrintExpenses
             .PrinterSettings = AppPrinterSetting
             .DefaultPageSettings.Landscape = True
         End With
+        Me.NewPrintJob = True
 
     End Sub
 
@@ -167,10 +172,14 @@ Public Class PrintExpenses
     Private Sub PDc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PDc.PrintPage
 
         ' Static keeps the page counter across PrintPage calls of this object and across jobs.
-        ' Preview and a later print both start on page one only because the receipt-list branch
-        ' sets it back to 1. It also stays 1 when page one ends without a second page, which
+        ' Each job starts on page one because BeginPrint marks a new job and the counter is
+        ' set back to 1 here. It also stays 1 when page one ends without a second page, which
         ' happens only when the month has no Documents rows.
         Static Page As Integer = 1
+        If Me.NewPrintJob Then
+            Page = 1
+            Me.NewPrintJob = False
+        End If
 
         'die aktuelle Graphic
         Dim Grafic As Graphics = e.Graphics
@@ -700,7 +709,7 @@ Public Class PrintExpenses
             ' sum, which can be negative. The taxable column shows only positive values, but the
             ' footer's taxable line prints this value as it is. Example: 120.00 - 150.00 prints
             ' -30.00 €.
-            ExpensesPrivate = CDec(TheBetrag)
+            If IsDBNull(TheBetrag) = False Then ExpensesPrivate = CDec(TheBetrag)
 
             'Summe ut
             TheBetrag = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & StartDate & "' AND Do_Date<='" & EndDate & "' AND Do_Payment=0")
@@ -711,13 +720,13 @@ Public Class PrintExpenses
             'Summe gesamte Ausgaben\\gesamte Ausgabe
             TheBetrag = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & StartDate & "' AND Do_Date<='" & EndDate & "' AND Do_Payment=1")
             If IsDBNull(TheBetrag) = False Then
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
             Else
-                TheBetrag = CDec(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
             End If
 
             ' ExpensesCompany is the month's payback. It is printed in blue on the footer's third
@@ -755,13 +764,13 @@ Public Class PrintExpenses
             ' payment 0, flat rates 168.00, no reductions: total 588.00 €, payback 468.00 €,
             ' difference 120.00 €.
             If IsDBNull(TheBetrag) = False Then
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
             Else
-                TheBetrag = CDec(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
-                TheBetrag = CDec(TheBetrag) + CDec(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_FlatRate)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction1)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
+                TheBetrag = CDec(TheBetrag) + ToAmount(AppDataSet.Expenses.Compute("SUM(Ep_Reduction2)", "Ep_Date>='" & StartDate & "' AND Ep_Date<='" & EndDate & "'"))
             End If
             MyUserData = Format(TheBetrag, "0.00 €")
             ' The three values go to footer rows 0, 2 and 1 in that order: total, payback,
@@ -969,6 +978,28 @@ Public Class PrintExpenses
 
         End If
 
+        'Zeichenobjekte freigeben
+        LinePen.Dispose()
+        PenBoldFrame.Dispose()
+        FontFormUserNormal.Dispose()
+        FontFormUserBold.Dispose()
+        FontFormReportNormal.Dispose()
+        FontFormReportItalic.Dispose()
+        FontFormExternalNormal.Dispose()
+        FontFormExternalBold.Dispose()
+        FontFormHeaderNormal.Dispose()
+        FontFormHeaderBig.Dispose()
+        BrushBlack.Dispose()
+        BrushBlue.Dispose()
+
     End Sub
+
+    ''' <summary>
+    ''' Wandelt ein Summenergebnis in Decimal um; DBNull ergibt 0
+    ''' </summary>
+    Private Shared Function ToAmount(ByVal Value As Object) As Decimal
+        If IsDBNull(Value) Then Return 0
+        Return CDec(Value)
+    End Function
 
 End Class
