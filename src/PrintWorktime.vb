@@ -66,6 +66,7 @@ Public Class PrintWorktime
                 .MinimumSize = New Size(600, 500)
             }
             PPD.ShowDialog()
+            PPD.Dispose()
         Else
             ' Prints straight to the printer from the application settings without showing a
             ' printer selection.
@@ -300,21 +301,21 @@ Public Class PrintWorktime
 
         'Print table summary
         PrintText = Format(TotalH, "0.00")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(7) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(7) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         PrintText = Format(TotalOvH, "0.00")
         If TotalOvH >= 0 Then
-            MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(8) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+            MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(8) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         Else
-            MyGraphs.DrawString(PrintText, My10BFont, BrushRed, (MyColX(8) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+            MyGraphs.DrawString(PrintText, My10BFont, BrushRed, (MyColX(8) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         End If
         PrintText = Format(TotalH025, "0.00")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(9) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(9) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         PrintText = Format(TotalH050, "0.00")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(10) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(10) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         PrintText = Format(TotalH100, "0.00")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(11) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(11) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
         PrintText = Format(TotalH200, "0.00")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(12) - 1) - MyGraphs.MeasureString(PrintText, My10Font).Width, HorizontalPosition)
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(12) - 1) - MyGraphs.MeasureString(PrintText, My10BFont).Width, HorizontalPosition)
 
         'draw Summary Table Header
         VerticalPosition = MyY + MyWidth - ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 4)
@@ -327,14 +328,14 @@ Public Class PrintWorktime
         MyGraphs.DrawString(My.Resources.Language.Prt_SickDays & ":", My10BFont, BrushBlack, MyX + 1, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 2))
         MyGraphs.DrawString(My.Resources.Language.Prt_ShortTimeWorkDays & ":", My10BFont, BrushBlack, MyX + 1, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 3))
 
-        MyGraphs.DrawString(WorkDays.ToString, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(WorkDays.ToString, My10Font).Width, VerticalPosition + 1)
+        MyGraphs.DrawString(WorkDays.ToString, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(WorkDays.ToString, My10BFont).Width, VerticalPosition + 1)
         ' Printed as taken/remaining, for example "2.5/20.0".
         PrintText = Format(HolidayDays, "0.0") & "/" & Format(GetRemainingHolidays(PrintMonth, PrintYear, 0), "0.0")
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10Font).Width, VerticalPosition + 1 + (MyGraphs.MeasureString("T", My10Font).Height + 2))
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10BFont).Width, VerticalPosition + 1 + (MyGraphs.MeasureString("T", My10Font).Height + 2))
         PrintText = SickDays.ToString
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10Font).Width, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 2))
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10BFont).Width, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 2))
         PrintText = ShortDays.ToString
-        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10Font).Width, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 3))
+        MyGraphs.DrawString(PrintText, My10BFont, BrushBlack, (MyColX(2) + 69) - MyGraphs.MeasureString(PrintText, My10BFont).Width, VerticalPosition + 1 + ((MyGraphs.MeasureString("T", My10Font).Height + 2) * 3))
 
         For i = 0 To 3
             MyGraphs.DrawLine(MyPen, MyX, VerticalPosition, MyColX(2) + 70, VerticalPosition)
@@ -358,6 +359,15 @@ Public Class PrintWorktime
 
         ' The report is always a single page, so a whole month plus the summary must fit on it.
         e.HasMorePages = False
+
+        My7Font.Dispose()
+        My10Font.Dispose()
+        My10BFont.Dispose()
+        My12Font.Dispose()
+        My18Font.Dispose()
+        MyPen.Dispose()
+        BrushBlack.Dispose()
+        BrushRed.Dispose()
 
     End Sub
 
