@@ -639,10 +639,11 @@ Public Class UcAdministration
     Private Sub ButNewExpenseRate_Click(sender As Object, e As EventArgs) Handles ButNewExpenseRate.Click
 
         Dim MyMaxCompException As Integer
-        If DtExpenseRates.Rows.Count > 0 Then
+        Dim MyMaxId As Object = DtExpenseRates.Compute("MAX(Ex_Id)", vbNullString)
+        If Not IsDBNull(MyMaxId) Then
             ' The new id is one above the highest loaded id, so ids 1, 4 and 7 give 8. It is
             ' unique only within the loaded table.
-            MyMaxCompException = CInt(DtExpenseRates.Compute("MAX(Ex_Id)", vbNullString)) + 1
+            MyMaxCompException = CInt(MyMaxId) + 1
         Else
             MyMaxCompException = 1
         End If
