@@ -211,7 +211,7 @@ Public Class UcHolidaysList
     '***************************************************************************************
     Private Sub UcHolidaysList_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         'Tabelle freimachen.
-        DtHolidaysList.Dispose()
+        If DtHolidaysList IsNot Nothing Then DtHolidaysList.Dispose()
     End Sub
 
     'FUNC **********************************************************************************
