@@ -80,14 +80,14 @@ Public Class UcInfoCenter
         ' sent.
         If BgwSendMessage.IsBusy = False AndAlso TxtMessage.TextLength > 0 Then
             WtbMessageSend.Enabled = False
-            BgwSendMessage.RunWorkerAsync()
+            BgwSendMessage.RunWorkerAsync(TxtMessage.Text)
         End If
     End Sub
 
 #Region "Background Workers"
     Private Sub BgwSendMessage_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BgwSendMessage.DoWork
         ' InsertMessage returning False is reported as Cancelled.
-        e.Cancel = Not (InsertMessage(TxtMessage.Text))
+        e.Cancel = Not (InsertMessage(CStr(e.Argument)))
     End Sub
 
     Private Sub BgwSendMessage_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BgwSendMessage.RunWorkerCompleted
@@ -95,7 +95,7 @@ Public Class UcInfoCenter
             TxtMessage.Text = String.Empty
             WtbMessageSend.Enabled = True
         Else
-            WtbMessageSend.Enabled = False
+            WtbMessageSend.Enabled = True
         End If
     End Sub
 
