@@ -71,6 +71,7 @@ Public Class UcMenu
     ''' makes the brush constructor throw.
     ''' </summary>
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
+        If Width <= 0 OrElse Height <= 0 Then Return
         Dim rect As New Rectangle(0, 0, Width, Height)
 
         Using lgb As New LinearGradientBrush(
