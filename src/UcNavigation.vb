@@ -100,6 +100,7 @@ Public Class UcNavigation
         grafik.DrawLine(myPen, 8, 245, Me.Width - 8, 245)   'under Worktime menu
         grafik.DrawLine(myPen, 8, 408, Me.Width - 8, 408)   'under Expense menu
         grafik.DrawLine(myPen, 8, 535, Me.Width - 8, 535)   'under Other menu
+        myPen.Dispose()
     End Sub
 
     'Navigation
