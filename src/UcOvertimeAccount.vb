@@ -80,6 +80,8 @@ Public Class UcOvertimeAccount
         TsmiExcel.Enabled = False
 
         LabRecordsValue.Text = "0"
+        LabTotalHrsValue.Text = Format$(Sum, "0.00")
+        LabTotalHrsValue.ForeColor = SystemColors.ControlText
       End If
 
       ' Last record in dataGridView is selected
@@ -244,9 +246,9 @@ Public Class UcOvertimeAccount
   End Sub
 
   Private Sub PanDetails_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles PanDetails.Paint
-    Dim Pen As New Pen(SystemColors.AppWorkspace, 2)
+    Dim Graph As Graphics = e.Graphics
 
-    Using Graph As Graphics = e.Graphics
+    Using Pen As New Pen(SystemColors.AppWorkspace, 2)
       ' Divider below the check box area, 10 pixels in from each side.
       Graph.DrawLine(Pen, 10, 42, PanDetails.Width - 10, 42)
     End Using
@@ -280,6 +282,7 @@ Public Class UcOvertimeAccount
       LabInfo.Enabled = True
 
       WtbNew.Enabled = True
+      TsmiNew.Enabled = True
 
     Else
       If MessageBox.Show(My.Resources.Language.Msg_OvertimeAccountDeactivated, My.Application.Info.Title,
@@ -300,6 +303,9 @@ Public Class UcOvertimeAccount
       WtbNew.Enabled = False
       WtbEdit.Enabled = False
       WtbDelete.Enabled = False
+      TsmiNew.Enabled = False
+      TsmiEdit.Enabled = False
+      TsmiDelete.Enabled = False
     End If
 
     ' The setting is stored only after the user confirmed the change; the reload then fills or
@@ -408,6 +414,11 @@ Public Class UcOvertimeAccount
         TsmiDelete.Enabled = False
       End If
 
+    Else
+      WtbDelete.Enabled = False
+      WtbEdit.Enabled = False
+      TsmiEdit.Enabled = False
+      TsmiDelete.Enabled = False
     End If
   End Sub
 
