@@ -18,7 +18,7 @@ Public Class UcWorktime
 #Region "Routines"
     ''' <summary>Select first row in worktime table</summary>
     Private Sub SelectFirstRow()
-        If DgvWorktime.Rows.Count > 1 Then
+        If DgvWorktime.Rows.Count > 0 Then
             DgvWorktime.FirstDisplayedScrollingRowIndex = 0
             DgvWorktime.Rows(0).Selected = True
         End If
@@ -300,7 +300,7 @@ Public Class UcWorktime
     ''' <summary>Destroy control</summary>
     Private Sub UcWorktime_Disposed(ByVal sender As Object, e As EventArgs) Handles MyBase.Disposed
         ' BsWorktime is created in OnLoad rather than by the designer, so it is disposed here.
-        BsWorktime.Dispose()
+        If BsWorktime IsNot Nothing Then BsWorktime.Dispose()
     End Sub
 #End Region
 
