@@ -53,9 +53,8 @@ Public Class FrmEditOvertimeAccount
     End Sub
 
     Private Sub FrmEditOvertimeAccount_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Dim DivPen As Pen = New Pen(SystemColors.AppWorkspace, 2)
-
-        Using G As Graphics = e.Graphics
+        Using DivPen As Pen = New Pen(SystemColors.AppWorkspace, 2)
+            Dim G As Graphics = e.Graphics
             G.DrawLine(DivPen, 20, 70, Width - 40, 70)
             G.DrawLine(DivPen, 20, 110, Width - 40, 110)
             G.DrawLine(DivPen, 20, 185, Width - 40, 185)
