@@ -499,9 +499,8 @@ Public Class FrmEditWorktime
     ' Linien für die Arbeitszeit zeichnen
     Private Sub PanWorkingHours_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PanWorkingHours.Paint
 
-        Dim Colo As New System.Drawing.Pen(SystemColors.AppWorkspace, 2)
-
-        Using GR As Graphics = e.Graphics
+        Using Colo As New System.Drawing.Pen(SystemColors.AppWorkspace, 2)
+            Dim GR As Graphics = e.Graphics
 
             ' Linie oberhalb Datum und Arbeitsstunden
             GR.DrawLine(Colo, 5, 45, PanWorkingHours.Width - 5, 45)
