@@ -269,6 +269,8 @@ Public Class ExpensesTests
             Dim Chart As DataVisualization.Charting.Chart = Field(Of DataVisualization.Charting.Chart)(Main.MyExAnalysis, "ChtAnalysisMonthly")
             ' One point for the only month with costs: flat rates plus deductions, and the total line.
             Assert.Equal(43.5, Assert.Single(Chart.Series(0).Points).YValues(0), 3)
+            ' The hotel receipt (kind 0) stands under the hotel legend.
+            Assert.Equal(100.0, Assert.Single(Chart.Series(1).Points).YValues(0), 3)
             Assert.Equal(173.5, Assert.Single(Chart.Series(4).Points).YValues(0), 3)
         End Using
     End Sub

@@ -224,22 +224,36 @@ Public Class FrameTests
         UserRow(AppDataSet)("User_Name") = "After Backup"
         SaveAppDataset()
         UserRow(AppDataSet)("User_Name") = "Not Saved"
-        WhenShown("FrmDataBackup", Sub(D)
-                                       Dim Chooser As OpenFileDialog = Field(Of OpenFileDialog)(D, "OpenFileDialog1")
-                                       WhenShown("DialogForm", Sub(F)
-                                                                   FileDialogPart(Of ComboBox)(Chooser, "fileNameComboBox").Text = Backup
-                                                                   FileDialogPart(Of Button)(Chooser, "openSaveButton").PerformClick()
-                                                               End Sub)
-                                       Field(Of Button)(D, "WtbSelection").PerformClick()
-                                       D.Close()
-                                   End Sub)
-        Press(Main, Keys.F4)
-        Pump(200)
+        Restore(Main, Backup)
         ' The main form closed through its own Closed handler, which saved the settings.
         Assert.True(Main.IsDisposed)
         Assert.Equal(Folder & "\", SavedSetting("StoragePath"))
         Assert.Equal(File.ReadAllText(Backup), File.ReadAllText(GetAppDatasetFile()))
         Directory.Delete(Folder, True)
+
+        ' Choosing the data file itself keeps it.
+        Main = StartProgram()
+        Main.IsNetworkAvailable = False
+        SaveAppDataset()
+        Dim Live As String = File.ReadAllText(GetAppDatasetFile())
+        Restore(Main, GetAppDatasetFile())
+        Assert.True(Main.IsDisposed)
+        Assert.Equal(Live, File.ReadAllText(GetAppDatasetFile()))
+    End Sub
+
+    ''' <summary>Chooses a backup file in F4's restore dialog as a user does; the program then closes.</summary>
+    Private Shared Sub Restore(main As FrmMain, chosen As String)
+        WhenShown("FrmDataBackup", Sub(D)
+                                       Dim Chooser As OpenFileDialog = Field(Of OpenFileDialog)(D, "OpenFileDialog1")
+                                       WhenShown("DialogForm", Sub(F)
+                                                                   FileDialogPart(Of ComboBox)(Chooser, "fileNameComboBox").Text = chosen
+                                                                   FileDialogPart(Of Button)(Chooser, "openSaveButton").PerformClick()
+                                                               End Sub)
+                                       Field(Of Button)(D, "WtbSelection").PerformClick()
+                                       D.Close()
+                                   End Sub)
+        Press(main, Keys.F4)
+        Pump(200)
     End Sub
 
     <Fact>

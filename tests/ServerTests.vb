@@ -99,6 +99,15 @@ Public Class ServerTests
             Field(Of Timer)(Info, "TmrRecallMessages").Interval = 100
             PumpUntil(Function() Messages.Controls.Count = 2)
             Assert.Equal("Hello server", CType(Messages.Controls(1), InfoMessage).MessageText)
+
+            ' A send that fails leaves the button ready for another try.
+            Worktime_3.My.Settings.DB_DatabaseName = "missing"
+            Text.Text = "Again"
+            Dim Send As Control = Field(Of Control)(Info, "WtbMessageSend")
+            Click(Info, "WtbMessageSend")
+            PumpUntil(Function() Send.Enabled)
+            Assert.True(Send.Enabled)
+            Assert.Equal("Again", Text.Text)
         End Using
     End Sub
 

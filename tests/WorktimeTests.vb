@@ -127,6 +127,12 @@ Public Class WorktimeTests
                     Field(Of Button)(F, "WtbSaveClose").PerformClick()
                     Field(Of CheckBox)(F, "ChbWorkingDay").Checked = True
                     Dim EndBox As ClTimebox = Field(Of ClTimebox)(F, "ClEnd")
+                    ' Typed hours past 24 give 24:00; pasted text that is no time gives 00:00.
+                    For Each Typed As String() In {({"2430", "24:00"}), ({"ab", "00:00"})}
+                        EndBox.Text = Typed(0)
+                        Raise(EndBox, "OnLeave")
+                        Assert.Equal(Typed(1), EndBox.Text)
+                    Next
                     EndBox.TextTime = "1715"
                     Raise(EndBox, "OnLeave")
                     Field(Of Button)(F, "WtbSaveNew").PerformClick()
