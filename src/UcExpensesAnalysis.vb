@@ -12,7 +12,7 @@ Public Class UcExpensesAnalysis
     Public Sub UpdateAnalysis()
         Dim EpDateBegin, EpDateEnd As Date
         Dim Result As Object
-        Dim EpFlatrate, DoVehicle, DoHotel, DoOther As Single
+        Dim EpFlatrate, DoHotel, DoVehicle, DoOther As Single
 
         '=====================
         'Monatsdiagramm füllen
@@ -53,17 +53,17 @@ Public Class UcExpensesAnalysis
                     EpFlatrate += CSng(Result)
                 End If
 
-                'Quittungen für Bus/Bahn und Kfz abrufen
-                DoVehicle = 0.0
-                Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=0")
-                If Not IsDBNull(Result) Then
-                    DoVehicle = CSng(Result)
-                End If
                 'Quittungen für Hotel abrufen
                 DoHotel = 0.0
-                Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=1")
+                Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=0")
                 If Not IsDBNull(Result) Then
                     DoHotel = CSng(Result)
+                End If
+                'Quittungen für Bus/Bahn und Kfz abrufen
+                DoVehicle = 0.0
+                Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=1")
+                If Not IsDBNull(Result) Then
+                    DoVehicle = CSng(Result)
                 End If
                 'Quittungen für Sonstiges abrufen
                 DoOther = 0.0
@@ -73,14 +73,14 @@ Public Class UcExpensesAnalysis
                 End If
                 ' Months without any cost are skipped entirely. All five series receive a point
                 ' together, so the stacked columns and the total line stay aligned by point index.
-                If EpFlatrate + DoVehicle + DoHotel + DoOther > 0 Then
+                If EpFlatrate + DoHotel + DoVehicle + DoOther > 0 Then
                     ' Only series 0 carries the month name as X value; the other series use AddY
                     ' and are stacked onto it by their position.
                     .Series(0).Points.AddXY(MonthName(Month, True), EpFlatrate)
-                    .Series(1).Points.AddY(DoVehicle)
-                    .Series(2).Points.AddY(DoHotel)
+                    .Series(1).Points.AddY(DoHotel)
+                    .Series(2).Points.AddY(DoVehicle)
                     .Series(3).Points.AddY(DoOther)
-                    .Series(4).Points.Add(New Double() {EpFlatrate + DoVehicle + DoHotel + DoOther})
+                    .Series(4).Points.Add(New Double() {EpFlatrate + DoHotel + DoVehicle + DoOther})
                 End If
             Next
             .EndInit()
@@ -112,17 +112,17 @@ Public Class UcExpensesAnalysis
                 EpFlatrate += CSng(Result)
             End If
 
-            'Quittungen für Bus/Bahn und Kfz abrufen
-            DoVehicle = 0.0
-            Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=0")
-            If Not IsDBNull(Result) Then
-                DoVehicle = CSng(Result)
-            End If
             'Quittungen für Hotel abrufen
             DoHotel = 0.0
-            Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=1")
+            Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=0")
             If Not IsDBNull(Result) Then
                 DoHotel = CSng(Result)
+            End If
+            'Quittungen für Bus/Bahn und Kfz abrufen
+            DoVehicle = 0.0
+            Result = AppDataSet.Documents.Compute("SUM(Do_Amount)", "Do_Date>='" & EpDateBegin.ToShortDateString & "' AND Do_Date<='" & EpDateEnd.ToShortDateString & "' AND Do_Kind=1")
+            If Not IsDBNull(Result) Then
+                DoVehicle = CSng(Result)
             End If
             'Quittungen für Sonstiges abrufen
             DoOther = 0.0
@@ -140,14 +140,14 @@ Public Class UcExpensesAnalysis
                 ' The flat rate slice is pulled out of the pie.
                 .Series(0).Points(0)("Exploded") = "True"
             End If
-            If DoVehicle > 0 Then
-                .Series(0).Points.AddY(DoVehicle)
+            If DoHotel > 0 Then
+                .Series(0).Points.AddY(DoHotel)
                 ' Each later slice colours the last added point, because its index depends on
                 ' which earlier sums were zero.
                 .Series(0).Points(.Series(0).Points.Count - 1).Color = Color.Blue
             End If
-            If DoHotel > 0 Then
-                .Series(0).Points.AddY(DoHotel)
+            If DoVehicle > 0 Then
+                .Series(0).Points.AddY(DoVehicle)
                 .Series(0).Points(.Series(0).Points.Count - 1).Color = Color.Yellow
             End If
             If DoOther > 0 Then
