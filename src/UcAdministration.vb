@@ -638,19 +638,19 @@ Public Class UcAdministration
 
     Private Sub ButNewExpenseRate_Click(sender As Object, e As EventArgs) Handles ButNewExpenseRate.Click
 
-        Dim MyMaxCompException As Integer
+        Dim MyNewRateId As Integer
         Dim MyMaxId As Object = DtExpenseRates.Compute("MAX(Ex_Id)", vbNullString)
         If Not IsDBNull(MyMaxId) Then
             ' The new id is one above the highest loaded id, so ids 1, 4 and 7 give 8. It is
             ' unique only within the loaded table.
-            MyMaxCompException = CInt(MyMaxId) + 1
+            MyNewRateId = CInt(MyMaxId) + 1
         Else
-            MyMaxCompException = 1
+            MyNewRateId = 1
         End If
 
         Dim MyNewRow As DataRow = DtExpenseRates.NewRow
 
-        MyNewRow.Item("Ex_Id") = MyMaxCompException
+        MyNewRow.Item("Ex_Id") = MyNewRateId
         MyNewRow.Item("Ex_Currency") = "EUR"
         MyNewRow.Item("Ex_Hrs08") = 0
         MyNewRow.Item("Ex_Hrs24") = 0
@@ -661,7 +661,7 @@ Public Class UcAdministration
         ' position. Editing starts in the country cell because the id column is read-only.
         For Each MyDgvRow As DataGridViewRow In DgvExpenseRates.Rows
 
-            If CInt(MyDgvRow.Cells(0).Value) = MyMaxCompException Then
+            If CInt(MyDgvRow.Cells(0).Value) = MyNewRateId Then
 
                 DgvExpenseRates.CurrentCell = MyDgvRow.Cells(1)
                 DgvExpenseRates.BeginEdit(True)
