@@ -100,9 +100,9 @@ Public Class UcWorktimeAnalysis
 
         ' With no recorded entries, only the current year is offered.
         If ModApplication.AppDataSet.WorkTime.Rows.Count > 0 Then
-            Dim IStartDay As Integer = ModApplication.GetFirstWorktimeDate.Year
-            Dim IEndDay As Integer = ModApplication.GetLastWorktimeDate.Year
-            For NewYear As Integer = IStartDay To IEndDay
+            Dim IStartYear As Integer = ModApplication.GetFirstWorktimeDate.Year
+            Dim IEndYear As Integer = ModApplication.GetLastWorktimeDate.Year
+            For NewYear As Integer = IStartYear To IEndYear
                 CmbYear.Items.Add(NewYear)
             Next
             ' Setting the selection in code does not raise SelectionChangeCommitted, so this line
