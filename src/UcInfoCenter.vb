@@ -93,10 +93,8 @@ Public Class UcInfoCenter
     Private Sub BgwSendMessage_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BgwSendMessage.RunWorkerCompleted
         If e.Cancelled = False Then
             TxtMessage.Text = String.Empty
-            WtbMessageSend.Enabled = True
-        Else
-            WtbMessageSend.Enabled = True
         End If
+        WtbMessageSend.Enabled = True
     End Sub
 
     Private Sub BgwRecallMessages_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BgwRecallMessages.DoWork
