@@ -399,21 +399,14 @@ Public Class UcOvertimeAccount
 
 
   Private Sub DgvOvertimeAccount_SelectionChanged(sender As Object, e As System.EventArgs) Handles DgvOvertimeAccount.SelectionChanged
-    If DgvOvertimeAccount.SelectedRows.Count > 0 AndAlso ChbUseOvertimeAccount.Checked Then
-      ' Only manual entries can be edited or deleted. Worktime rows carry DcMy False and keep the
-      ' DcNo default of -1.
-      If CBool(DgvOvertimeAccount.SelectedRows(0).Cells(0).Value) AndAlso CInt(DgvOvertimeAccount.SelectedRows(0).Cells(1).Value) > -1 Then
-        WtbDelete.Enabled = True
-        WtbEdit.Enabled = True
-        TsmiEdit.Enabled = True
-        TsmiDelete.Enabled = True
-      Else
-        WtbDelete.Enabled = False
-        WtbEdit.Enabled = False
-        TsmiEdit.Enabled = False
-        TsmiDelete.Enabled = False
-      End If
-
+    ' Only manual entries can be edited or deleted. Worktime rows carry DcMy False and keep the
+    ' DcNo default of -1.
+    If DgvOvertimeAccount.SelectedRows.Count > 0 AndAlso ChbUseOvertimeAccount.Checked AndAlso
+        CBool(DgvOvertimeAccount.SelectedRows(0).Cells(0).Value) AndAlso CInt(DgvOvertimeAccount.SelectedRows(0).Cells(1).Value) > -1 Then
+      WtbDelete.Enabled = True
+      WtbEdit.Enabled = True
+      TsmiEdit.Enabled = True
+      TsmiDelete.Enabled = True
     Else
       WtbDelete.Enabled = False
       WtbEdit.Enabled = False
